@@ -1,0 +1,52 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents j56 As System.Windows.Forms.Label
+    Friend WithEvents j53 As System.Windows.Forms.Label
+    Friend WithEvents j45 As System.Windows.Forms.PictureBox
+    Friend WithEvents j42 As System.Windows.Forms.PictureBox
+    Friend WithEvents j47 As System.Windows.Forms.Label
+    Friend WithEvents j44 As System.Windows.Forms.PictureBox
+    Friend WithEvents j41 As System.Windows.Forms.PictureBox
+    Friend WithEvents j46 As System.Windows.Forms.Label
+    Friend WithEvents j43 As System.Windows.Forms.Label
+    Friend WithEvents j35 As System.Windows.Forms.PictureBox
+    Friend WithEvents j32 As System.Windows.Forms.PictureBox
+    Friend WithEvents j37 As System.Windows.Forms.Label
+    Friend WithEvents j34 As System.Windows.Forms.PictureBox
+    Friend WithEvents j31 As System.Windows.Forms.PictureBox
+    Friend WithEvents j36 As System.Windows.Forms.Label
+    Friend WithEvents j33 As System.Windows.Forms.Label
+    Friend WithEvents j25 As System.Windows.Forms.PictureBox
+    Friend WithEvents j22 As System.Windows.Forms.PictureBox
+    Friend WithEvents j27 As System.Windows.Forms.Label
+    Friend WithEvents j24 As System.Windows.Forms.PictureBox
+    Friend WithEvents j21 As System.Windows.Forms.PictureBox
+    Friend WithEvents j26 As System.Windows.Forms.Label
+    Friend WithEvents j23 As System.Windows.Forms.Label
+    Friend WithEvents Timer12 As System.Windows.Forms.Timer
+    Friend WithEvents Timer13 As System.Windows.Forms.Timer
+    Friend WithEvents Timer14 As System.Windows.Forms.Timer
+    Friend WithEvents Timer15 As System.Windows.Forms.Timer
+    Friend WithEvents Timer16 As System.Windows.Forms.Timer
+    Friend WithEvents Timer17 As System.Windows.Forms.Timer
+    Friend WithEvents Timer18 As System.Windows.Forms.Timer
+    Friend WithEvents pagego As System.Windows.Forms.Button
+    Friend WithEvents pageback As System.Windows.Forms.Button
+    Public WithEvents listpage As System.Windows.Forms.Label
+    Friend WithEvents Timerlist As System.Windows.Forms.Timer
+    Friend WithEvents Timergoroom As System.Windows.Forms.Timer
+    Friend WithEvents ShowonlineToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer7 As System.Windows.Forms.Timer
+    Friend WithEvents ListBox1 As System.Windows.Forms.ListBox
+    Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
+    Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
+    Friend WithEvents HowtosetlanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Sdf234ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Timer8 As System.Windows.Forms.Timer
+    Friend WithEvents SetnicknameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Button7 As System.Windows.Forms.Button
+    Friend WithEvents LiuyanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents s100 As System.Windows.Forms.CheckBox
+    Friend WithEvents s102 As System.Windows.Forms.CheckBox
+End Class

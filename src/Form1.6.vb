@@ -1,0 +1,420 @@
+Imports System.Net
+Imports Microsoft.VisualBasic.Compatibility
+
+Partial Public Class Form1
+    Inherits System.Windows.Forms.Form
+    Private Sub Form1_Load(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles MyBase.Load
+        Dim config As String
+        SoftVer1 = My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor
+        softweb = "http://www.zalvirio.example/"
+        adminlogin.Enabled = False
+        Dim workingArea As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim iShortResult As Short
+        If VB6.PixelsToTwipsX(workingArea.Width) < 15000 Then
+            iShortResult = MsgBox("系统提示：程序要求系统显示分辨率至少达到1024 X 768，否则无法启动 ...", MsgBoxStyle.OkOnly, "系统错误 ...")
+            End
+        End If
+        slistmus = 0
+        ProgressBar1.Visible = False
+        ReDim racehtm(10)
+        racehtm(0) = 0
+        racehtm(1) = 0
+        racehtm(2) = 0
+        racehtm(3) = 0
+        racehtm(4) = 0
+        racehtm(5) = 0
+        racehtm(6) = 0
+        racehtm(7) = 0
+        racehtm(8) = 0
+        racehtm(9) = 0
+        racehtm(10) = 0
+        l11i = 0
+        CTRANS = 1
+        Count = 0
+        Maps = ""
+        wserver = ""
+        shou = 0
+        smin = 0
+        ssec = 30
+        damage = 0
+        weather = 0
+        iamroomer = False
+        iamser = False
+        rbrnetisrun = False
+        rbrisrun = False
+        Dim rbr2 As Integer = 0
+        For Each p As Process In Process.GetProcesses()
+            If InStr(LCase(p.ProcessName), "lobby") Then
+                rbr2 += 1
+            End If
+        Next
+        If rbr2 > 1 Then End
+
+        Me.Text = "理查德·伯恩斯拉力赛(RBR)游戏大厅 - RBR LOBBY v" & SoftVer1 & " - Power by DORVONO"
+        metext = Me.Text
+        mypcname = My.Computer.Name
+        If InStr(mypcname, " ") Then
+            mypcname = Replace(mypcname, " ", "_")
+        End If
+        isadmin = 0
+        WebBrowser1.Navigate(New System.Uri("about:blank"))
+        WebBrowser1.Width = VB6.TwipsToPixelsX(12625)
+        WebBrowser1.Height = VB6.TwipsToPixelsY(7775)
+        WebBrowser1.Top = VB6.TwipsToPixelsY(2765)
+        WebBrowser1.Left = VB6.TwipsToPixelsX(2610)
+        Image1.Left = 0
+        Image1.Top = 100
+        t3i = 0
+        t4i = 0
+        t5i = 0
+
+
+
+        Dim config_file, buf As String
+        config_file = My.Application.Info.DirectoryPath & "\config.txt"
+        Dim txt_config
+
+
+        Dim file_number As Integer
+        file_number = FreeFile()
+        FileOpen(file_number, config_file, OpenMode.Input)
+
+        While Not (EOF(file_number))
+            buf = LineInput(file_number)
+
+            config = config & buf & Chr(13) & Chr(10)
+
+        End While
+        FileClose(file_number)
+
+        If InStr(config, ":") > 0 Then
+            txt_config = Split(config, Chr(13) & Chr(10))
+
+            For icon1 As Short = 0 To UBound(txt_config)
+                If InStr(txt_config(icon1), "vol:") > 0 Then
+                    vol = Split(txt_config(icon1), ":")(1)
+                    If vol > 100 Then vol = 100
+                    If vol < 0 Then vol = 0
+                    If vol = 100 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem11.Checked = True
+                    ElseIf vol = 0 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem1.Checked = True
+                    ElseIf vol = 10 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem2.Checked = True
+                    ElseIf vol = 20 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem3.Checked = True
+                    ElseIf vol = 30 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem4.Checked = True
+                    ElseIf vol = 40 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem5.Checked = True
+                    ElseIf vol = 50 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem6.Checked = True
+                    ElseIf vol = 60 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem7.Checked = True
+                    ElseIf vol = 70 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem8.Checked = True
+                    ElseIf vol = 80 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem9.Checked = True
+                    ElseIf vol = 90 Then
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem10.Checked = True
+                    Else
+                        vol = 100
+                        ToolStripMenuItem1.Checked = False
+                        ToolStripMenuItem2.Checked = False
+                        ToolStripMenuItem3.Checked = False
+                        ToolStripMenuItem4.Checked = False
+                        ToolStripMenuItem5.Checked = False
+                        ToolStripMenuItem6.Checked = False
+                        ToolStripMenuItem7.Checked = False
+                        ToolStripMenuItem8.Checked = False
+                        ToolStripMenuItem9.Checked = False
+                        ToolStripMenuItem10.Checked = False
+                        ToolStripMenuItem11.Checked = False
+                        ToolStripMenuItem11.Checked = True
+                    End If
+
+                End If
+                If InStr(txt_config(icon1), "uid:") > 0 Then
+                    uid = Split(txt_config(icon1), "uid:")(1)
+
+                End If
+                If InStr(txt_config(icon1), "rbrpass:") > 0 Then
+                    rbrpass = Split(txt_config(icon1), "rbrpass:")(1)
+
+                End If
+                If InStr(txt_config(icon1), "bbsname:") > 0 Then
+                    bbsname = Split(txt_config(icon1), "bbsname:")(1)
+
+                End If
+                If InStr(txt_config(icon1), "nickname:") > 0 Then
+                    nickname = Split(txt_config(icon1), "nickname:")(1)
+                    TextBox2.Text = nickname
+                End If
+                If InStr(nickname, "zalvirio") > 0 And rbrpass = "" Then
+                    rbrpass = "YOUR_DEFAULT_PASSWORD_HASH"
+                End If
+                If InStr(txt_config(icon1), "pcport:") > 0 Then
+                    pcport = Split(txt_config(icon1), "pcport:")(1)
+                End If
+                If InStr(txt_config(icon1), "roomname:") > 0 Then
+                    roomname = Split(txt_config(icon1), "roomname:")(1)
+                End If
+                If InStr(txt_config(icon1), "softweb:") > 0 Then
+                    softweb = Split(txt_config(icon1), "softweb:")(1)
+                End If
+                If InStr(txt_config(icon1), "rbrver:") > 0 Then
+                    rbrver = Split(txt_config(icon1), "rbrver:")(1)
+                End If
+                If InStr(txt_config(icon1), "GPATH:") > 0 Then
+                    GPATH = Split(txt_config(icon1), "GPATH:")(1)
+                End If
+                If InStr(txt_config(icon1), "CCAR:") > 0 Then
+                    CCAR = Split(txt_config(icon1), "CCAR:")(1)
+                End If
+                If InStr(txt_config(icon1), "CTRANS:") > 0 Then
+                    CTRANS = Split(txt_config(icon1), "CTRANS:")(1)
+                End If
+                If InStr(txt_config(icon1), "mypcip:") > 0 Then
+                    mypcip2 = Split(txt_config(icon1), "mypcip:")(1)
+                End If
+            Next icon1
+        End If
+        WebBrowser3.Navigate(New System.Uri(softweb & "/rbr/banner.asp"))
+
+
+        WebBrowser3.Width = Image2.Size.Width + 15
+        WebBrowser3.Height = Image2.Size.Height + 15
+
+        Image2.Visible = False
+        Timer1.Enabled = True
+
+
+
+        b51.Top = b71.Top
+        b51.Left = b51.Left
+        b81.Top = b61.Top
+        b81.Left = b61.Left
+        b71.Top = b41.Top
+        b71.Left = b41.Left
+        b61.Top = b31.Top
+        b61.Left = b31.Left
+        b52.Top = b72.Top
+        b52.Left = b52.Left
+        b82.Top = b62.Top
+        b82.Left = b62.Left
+        b72.Top = b42.Top
+        b72.Left = b42.Left
+        b62.Top = b32.Top
+        b62.Left = b32.Left
+
+        sfdfgsfdh.Enabled = False
+        fdgasfd.Enabled = False
+
+        If InStr(mypcname, ",") > 0 Then
+            mypcname = Split(mypcname, ",")(0)
+        End If
+        If InStr(roomname, ",") > 0 Then
+            roomname = Split(roomname, ",")(0)
+        End If
+        If InStr(nickname, ",") > 0 Then
+            nickname = Split(nickname, ",")(0)
+        End If
+
+
+        Dim U_tmp As String = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & _
+            CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+
+        Dim ab As String = GetBody(softweb & "rbr/alllow.asp?" & U_tmp & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+        If InStr(ab, "howallonline:") > 0 Then
+            Label11.Text = "USER:" & Split(Split(ab, "howallonline:")(1), "||")(0)
+        End If
+        If InStr(ab, "howallserver:") > 0 Then
+            Label12.Text = "SERVER:" & Split(Split(ab, "howallserver:")(1), "||")(0)
+        End If
+
+        If InStr(ab, "adminlist:") > 0 Then
+            adminlist = Split(Split(ab, "adminlist:")(1), "||")(0)
+            upracedate.Label8.Text = adminlist
+            If InStr("/" & adminlist & "/", "/" & nickname & "/") Then
+                upracedate.Button1.Enabled = True
+            Else
+                upracedate.Button1.Enabled = False
+            End If
+        End If
+
+
+
+        If InStr(nickname, "zalvirio") > 0 Then
+            zalvirio.Enabled = True
+        End If
+        If InStr(ab, "||") > 0 Then
+            alllow = ab
+            WebBrowser1.Navigate(New System.Uri(softweb & "rbr/default.asp?" & U_tmp & "&mypcname=" & mypcname & "&mcode=" & mcode))
+        Else
+            image4.Visible = True
+            image4.BringToFront()
+        End If
+
+
+        Dim t As System.Diagnostics.Process
+
+        For Each t In System.Diagnostics.Process.GetProcesses
+
+            If InStr(LCase(t.ProcessName), "rbrnet") Then
+
+
+                Dim stopflash As Object
+                stopflash = False
+
+
+                If InStr(nickname, "zalvirio.com") = 0 And stopflash = False Then
+
+                    If stopflash = True Then
+                        t.Kill()
+                    Else
+                        If MessageBox.Show("RBR游戏大厅提示:发现您已经开了RBRNET，大厅也是通过自动打开一个来联网，但开多个会出错，是否现在退出已经打开的RBRNET软件?", "系统提示", MessageBoxButtons.YesNo) = DialogResult.Yes Then
+                            stopflash = True
+                            t.Kill()
+                        End If
+                    End If
+                Else
+                    t.Kill()
+                End If
+            End If
+
+
+        Next
+        Dim strHostName As String = Dns.GetHostName()
+        Dim Ip As IPAddress() = Dns.GetHostEntry(strHostName).AddressList
+        mypcip = Ip(0).ToString
+        NowipToolStripMenuItem.Text = "当前:" & mypcip
+        BeforeipToolStripMenuItem.Text = "上次:" & mypcip2
+        If mypcip <> mypcip2 Then
+            BeforeipToolStripMenuItem.Text = BeforeipToolStripMenuItem.Text & " 不同"
+        End If
+
+    End Sub
+
+
+End Class

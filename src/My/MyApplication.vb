@@ -1,0 +1,8 @@
+Option Strict On
+Option Explicit On
+Imports Microsoft.VisualBasic.ApplicationServices
+
+Namespace My
+    Partial Friend Class MyApplication
+    End Class
+End Namespace
