@@ -9,7 +9,7 @@ Partial Public Class Form1
     Private Sub j35_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j35.MouseMove
         If Timer13.Enabled = False Then Timer13.Enabled = True
     End Sub
-    Private Sub j36_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j36_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j36.MouseMove
         If Timer13.Enabled = False Then Timer13.Enabled = True
     End Sub
     Private Sub j37_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j37.MouseMove
@@ -35,7 +35,7 @@ Partial Public Class Form1
     Private Sub j45_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j45.MouseMove
         If Timer14.Enabled = False Then Timer14.Enabled = True
     End Sub
-    Private Sub j46_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j46_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j46.MouseMove
         If Timer14.Enabled = False Then Timer14.Enabled = True
     End Sub
     Private Sub j47_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j47.MouseMove
@@ -61,7 +61,7 @@ Partial Public Class Form1
     Private Sub j55_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j55.MouseMove
         If Timer15.Enabled = False Then Timer15.Enabled = True
     End Sub
-    Private Sub j56_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j56_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j56.MouseMove
         If Timer15.Enabled = False Then Timer15.Enabled = True
     End Sub
     Private Sub j57_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j57.MouseMove
@@ -87,7 +87,7 @@ Partial Public Class Form1
     Private Sub j65_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j65.MouseMove
         If Timer16.Enabled = False Then Timer16.Enabled = True
     End Sub
-    Private Sub j66_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j66_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j66.MouseMove
         If Timer16.Enabled = False Then Timer16.Enabled = True
     End Sub
     Private Sub j67_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j67.MouseMove
@@ -113,7 +113,7 @@ Partial Public Class Form1
     Private Sub j75_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j75.MouseMove
         If Timer17.Enabled = False Then Timer17.Enabled = True
     End Sub
-    Private Sub j76_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label17.MouseMove
+    Private Sub j76_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j76.MouseMove
         If Timer17.Enabled = False Then Timer17.Enabled = True
     End Sub
     Private Sub j77_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j77.MouseMove
@@ -139,7 +139,7 @@ Partial Public Class Form1
     Private Sub j85_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j85.MouseMove
         If Timer18.Enabled = False Then Timer18.Enabled = True
     End Sub
-    Private Sub j86_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label18.MouseMove
+    Private Sub j86_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j86.MouseMove
         If Timer18.Enabled = False Then Timer18.Enabled = True
     End Sub
     Private Sub j87_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j87.MouseMove

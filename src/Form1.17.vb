@@ -2,15 +2,6 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 
-    ''' <summary>
-    ''' The A entry point takes ANSI strings, so paths are converted to the system code page before
-    ''' the call. The return value is not checked anywhere below.
-    ''' </summary>
-    Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" _
-(ByVal hwnd As Integer, ByVal lpOperation As String, _
-ByVal lpFile As String, ByVal lpParameters As String, _
-ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
-
     Public WithEvents Label4 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
     Public WithEvents Label5 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
     Public WithEvents Label6 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray

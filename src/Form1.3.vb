@@ -233,7 +233,7 @@ Partial Public Class Form1
     ''' Menu 2 does not use the embedded browser. It opens the forum in the system's default browser
     ''' instead, so WebBrowser1 keeps whatever page it already had.
     ''' </summary>
-    Private Sub b22_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b22.Click
+    Private Sub b22_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b22.Click, b21.Click
         If Button8.Visible = True Then
             w0.Visible = False
             w1.Visible = False
@@ -368,7 +368,7 @@ Partial Public Class Form1
     ''' Menu 3: clears any open panel and loads default.asp?menu=3. Raising the browser before the
     ''' comma trimming has no effect on the URL, because the URL is built afterwards.
     ''' </summary>
-    Private Sub b32_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b32.Click
+    Private Sub b32_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b32.Click, b31.Click
         If Button8.Visible = True Then
             w0.Visible = False
             w1.Visible = False

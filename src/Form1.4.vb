@@ -742,7 +742,7 @@ Partial Public Class Form1
 	''' Opens the download page. Unlike the sign-up and server list handlers, it checks neither uid
 	''' nor nickname. The page loads with whatever values are set, including empty ones.
 	''' </summary>
-	Private Sub b82_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b82.Click
+	Private Sub b82_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles b82.Click, updatesoft.Click
 		Dim query As String
 		If Button8.Visible = True Then
 			w0.Visible = False

@@ -372,11 +372,7 @@ Partial Public Class Form1
         If Timer11.Enabled = False Then Timer11.Enabled = True
     End Sub
 
-    ''' <summary>
-    ''' This handler and j26_MouseMove both handle Label16, so one move over it starts Timer11 and
-    ''' Timer12.
-    ''' </summary>
-    Private Sub j16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j16_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j16.MouseMove
         If Timer11.Enabled = False Then Timer11.Enabled = True
     End Sub
 
@@ -404,7 +400,7 @@ Partial Public Class Form1
         If Timer12.Enabled = False Then Timer12.Enabled = True
     End Sub
 
-    Private Sub j26_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles Label16.MouseMove
+    Private Sub j26_MouseMove(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles j26.MouseMove
         If Timer12.Enabled = False Then Timer12.Enabled = True
     End Sub
 

@@ -300,6 +300,7 @@ Partial Class Form1
         Me.mm0759 = New System.Windows.Forms.Timer(Me.components)
         Me.mm0759all = New System.Windows.Forms.Timer(Me.components)
         Me.uprace = New System.Windows.Forms.Timer(Me.components)
+        Me.zalvirio = New System.Windows.Forms.Timer(Me.components)
         Me.MainMenu1.SuspendLayout()
         CType(Me.b81, System.ComponentModel.ISupportInitialize).BeginInit()
         CType(Me.b82, System.ComponentModel.ISupportInitialize).BeginInit()
@@ -3591,6 +3592,10 @@ Partial Class Form1
         'uprace
         '
         Me.uprace.Interval = 300000
+        '
+        'zalvirio
+        '
+        Me.zalvirio.Interval = 3000
         '
         'Form1
         '
