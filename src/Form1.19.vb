@@ -49,16 +49,18 @@ Partial Public Class Form1
             Timer8_Tick(Timer8, e)
             Timer8.Enabled = True
         ElseIf sender Is PictureBox2 Or sender Is PictureBox5 Then
-            ' Label, box and note in rows 40 px apart, right of the pictures.
-            Dim rows()() As Control = {New Control() {Label19, TextBox3, Label20}, New Control() {Label13, TextBox1, Label18}, New Control() {Label14, TextBox2, Label17}, New Control() {Label16, ComboBox1, ListBox1}, New Control() {Label15, TextBox5, CheckBox1}, New Control() {Label21, TextBox4, Label22}}
-            For i As Integer = 0 To UBound(rows)
-                rows(i)(0).Location = New Point(360, 230 + 40 * i)
-                rows(i)(1).Location = New Point(490, 226 + 40 * i)
-                rows(i)(2).Location = New Point(760, 230 + 40 * i)
+            ' Label, box and note side by side in rows, right of the pictures.
+            Dim rows()() As Control = {New Control() {Label19, TextBox3, Label20}, New Control() {Label13, TextBox1, Label18}, New Control() {Label14, TextBox2, Label17}, New Control() {Label16, ComboBox1, ListBox1}, New Control() {Label15, TextBox5, CheckBox1}, New Control() {Label21, TextBox4, Label22}, New Control() {CheckBox2, CheckBox3}}
+            Dim y As Integer = image4.Top + 60
+            For Each row() As Control In rows
+                Dim x As Integer = image4.Left + 30 + PictureBox1.Width + 20
+                For Each c As Control In row
+                    c.Location = New Point(x, y)
+                    x = c.Right + 10
+                Next
+                y += row.Max(Function(c) c.Height) + 10
             Next
-            CheckBox2.Location = New Point(490, 540)
-            CheckBox3.Location = New Point(640, 540)
-            Button1.Location = New Point(490, 580)
+            Button1.Location = New Point(TextBox3.Left, y)
             For Each c As Control In settings
                 c.Visible = True
                 c.BringToFront()
