@@ -42,7 +42,8 @@ Public Module Harness
         uiThread.IsBackground = True
         uiThread.Start()
         Lobby = WaitFor(Function() Application.OpenForms.OfType(Of Form1).FirstOrDefault(Function(f) f.IsHandleCreated))
-        Ui(Sub() Application.DoEvents())
+        ' Form1_Load pumps messages on its way; its last step shows this machine's address.
+        WaitFor(Function() Lobby.NowipToolStripMenuItem.Text.StartsWith("当前:"))
         Return Lobby
     End Function
 

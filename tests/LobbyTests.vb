@@ -265,25 +265,23 @@ Public Class LobbyTests
 
     <Fact>
     Public Sub CountdownHandsShutdownToCmd()
-        Dim f As Form3 = Nothing
         Dim lobby As Form1 = Start()
         Dim log As String = Path.Combine(Folder, "path/cmd.log")
+        Dim countdown = Function(choose As Action(Of Form3)) As String
+                            Dim f As Form3 = Opens(Sub() Raise(lobby.RestartToolStripMenuItem, "OnClick"))
+                            Ui(Sub() choose(f))
+                            Raise(f.Button1, "OnClick")
+                            Finished()
+                            Return File.ReadAllLines(log).Last()
+                        End Function
         File.Delete(log)
-        f = Opens(Sub() Raise(lobby.RestartToolStripMenuItem, "OnClick"))
-        Ui(Sub()
-               f.TextBox1.Text = "1"
-               f.TextBox2.Text = "2"
-               f.TextBox3.Text = "30"
-               f.RadioButton1.Checked = True
-           End Sub)
-        Raise(f.Button1, "OnClick")
-        Finished()
-        Assert.Equal("Shutdown -s -t 3750", File.ReadAllLines(log).Last())
-        f = Opens(Sub() Raise(lobby.RestartToolStripMenuItem, "OnClick"))
-        Ui(Sub() f.RadioButton3.Checked = True)
-        Raise(f.Button1, "OnClick")
-        Finished()
-        Assert.Equal("shutdown -a", File.ReadAllLines(log).Last())
+        Assert.Equal("Shutdown -s -t 3750", countdown(Sub(f)
+                                                           f.TextBox1.Text = "1"
+                                                           f.TextBox2.Text = "2"
+                                                           f.TextBox3.Text = "30"
+                                                           f.RadioButton1.Checked = True
+                                                       End Sub))
+        Assert.Equal("shutdown -a", countdown(Sub(f) f.RadioButton3.Checked = True))
     End Sub
 
     <Fact>
