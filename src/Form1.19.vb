@@ -25,6 +25,7 @@ Partial Public Class Form1
     Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseDown, PictureBox2.MouseDown, PictureBox3.MouseDown, PictureBox4.MouseDown, PictureBox5.MouseDown, PictureBox6.MouseDown
         Dim settings() As Control = {Label13, Label14, Label15, Label16, Label17, Label18, Label19, Label20, Label21, Label22, TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, CheckBox1, CheckBox2, CheckBox3, ComboBox1, ListBox1, Button1}
         Dim tracks() As Control = {GroupBox1, GroupBox2, w0, w1, w2, d0, d1, d2, d3, sall, Button8}
+        Dim pictures() As Control = {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5, PictureBox6, Label11}
         Timer8.Enabled = False
         Button7.Visible = False
         For Each c As Control In Me.Controls
@@ -38,7 +39,7 @@ Partial Public Class Form1
         Next
 
         If sender Is PictureBox1 Or sender Is PictureBox4 Then
-            For Each c As Control In New Control() {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5, PictureBox6, Label11}
+            For Each c As Control In pictures
                 c.Visible = False
             Next
             listpage.Text = "1"
@@ -66,9 +67,10 @@ Partial Public Class Form1
                 c.BringToFront()
             Next
         Else
-            For Each c As Control In New Control() {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5, PictureBox6, Label11, Label12}
+            For Each c As Control In pictures
                 c.Visible = False
             Next
+            Label12.Visible = False
             For Each c As Control In Me.Controls
                 If c.Name Like "s###" Then c.Visible = True : c.BringToFront()
             Next
