@@ -19,6 +19,12 @@ Public Class LobbyTests
         Ui(Sub() f.TextBox3.Text = roomName)
     End Sub
 
+    ''' <summary>Starts the game stand-in and waits until the lobby can see it.</summary>
+    Private Shared Function StartGame() As Process
+        StartGame = Process.Start(Path.Combine(Folder, "game/RichardBurnsRally_SSE.exe"))
+        WaitFor(Function() Running("RichardBurnsRally_SSE"))
+    End Function
+
     Private Shared Sub OpenRoomList(ByVal f As Form1)
         Raise(f.b62, "OnClick")
         Raise(f.PictureBox1, "OnMouseDown")
@@ -243,13 +249,12 @@ Public Class LobbyTests
     <Fact>
     Public Sub ProcessWatchEndsAGameRunningWithoutRBRnet()
         Dim f As Form1 = Start()
-        Dim game As Process = Process.Start(Path.Combine(Folder, "game/RichardBurnsRally_SSE.exe"))
-        WaitFor(Function() Running("RichardBurnsRally_SSE"))
+        Dim game As Process = StartGame()
         Raise(f.Timer6, "OnTick")
         Assert.True(game.WaitForExit(5000))
         Process.Start(Path.Combine(Folder, "RBRnet.exe"))
-        game = Process.Start(Path.Combine(Folder, "game/RichardBurnsRally_SSE.exe"))
-        WaitFor(Function() Running("RBRnet") IsNot Nothing And Running("RichardBurnsRally_SSE") IsNot Nothing)
+        game = StartGame()
+        WaitFor(Function() Running("RBRnet"))
         Raise(f.Timer6, "OnTick")
         Assert.False(game.WaitForExit(1000))
     End Sub
@@ -257,8 +262,7 @@ Public Class LobbyTests
     <Fact>
     Public Sub QuitGameEndsTheGame()
         Dim f As Form1 = Start()
-        Dim game As Process = Process.Start(Path.Combine(Folder, "game/RichardBurnsRally_SSE.exe"))
-        WaitFor(Function() Running("RichardBurnsRally_SSE"))
+        Dim game As Process = StartGame()
         Raise(f.Button5, "OnClick")
         Assert.True(game.WaitForExit(5000))
     End Sub
