@@ -31,13 +31,50 @@ Partial Class upracedate
         Me.Button2 = New System.Windows.Forms.Button
         Me.SuspendLayout()
         '
-        'Label1 to Label7: seven lines of text; Label8: the referee list beside "裁判:" (Label2)
+        'Label1
         '
-        For Each l As System.Windows.Forms.Label In New System.Windows.Forms.Label() {Me.Label1, Me.Label2, Me.Label3, Me.Label4, Me.Label5, Me.Label6, Me.Label7}
-            l.AutoSize = True
-            l.Location = New System.Drawing.Point(12, 12 + 24 * (Me.Controls.Count))
-            Me.Controls.Add(l)
-        Next
+        Me.Label1.AutoSize = True
+        Me.Label1.Location = New System.Drawing.Point(12, 12)
+        Me.Label1.Name = "Label1"
+        '
+        'Label2
+        '
+        Me.Label2.AutoSize = True
+        Me.Label2.Location = New System.Drawing.Point(12, 36)
+        Me.Label2.Name = "Label2"
+        '
+        'Label3
+        '
+        Me.Label3.AutoSize = True
+        Me.Label3.Location = New System.Drawing.Point(12, 60)
+        Me.Label3.Name = "Label3"
+        '
+        'Label4
+        '
+        Me.Label4.AutoSize = True
+        Me.Label4.Location = New System.Drawing.Point(12, 84)
+        Me.Label4.Name = "Label4"
+        '
+        'Label5
+        '
+        Me.Label5.AutoSize = True
+        Me.Label5.Location = New System.Drawing.Point(12, 108)
+        Me.Label5.Name = "Label5"
+        '
+        'Label6
+        '
+        Me.Label6.AutoSize = True
+        Me.Label6.Location = New System.Drawing.Point(12, 132)
+        Me.Label6.Name = "Label6"
+        '
+        'Label7
+        '
+        Me.Label7.AutoSize = True
+        Me.Label7.Location = New System.Drawing.Point(12, 156)
+        Me.Label7.Name = "Label7"
+        '
+        'Label8: the referee list beside "裁判:" (Label2)
+        '
         Me.Label8.AutoSize = True
         Me.Label8.Location = New System.Drawing.Point(80, 36)
         Me.Label8.Name = "Label8"
@@ -60,6 +97,13 @@ Partial Class upracedate
         'upracedate
         '
         Me.ClientSize = New System.Drawing.Size(520, 230)
+        Me.Controls.Add(Me.Label1)
+        Me.Controls.Add(Me.Label2)
+        Me.Controls.Add(Me.Label3)
+        Me.Controls.Add(Me.Label4)
+        Me.Controls.Add(Me.Label5)
+        Me.Controls.Add(Me.Label6)
+        Me.Controls.Add(Me.Label7)
         Me.Controls.Add(Me.Label8)
         Me.Controls.Add(Me.Button1)
         Me.Controls.Add(Me.Button2)

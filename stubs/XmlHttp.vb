@@ -8,7 +8,6 @@ Imports System.Runtime.InteropServices
 Public Class XmlHttp
     Private method As String
     Private url As String
-    Private ReadOnly headers As New WebHeaderCollection
     Public ResponseBody As Byte()
 
     Public Sub Open(ByVal method As String, ByVal url As String, Optional ByVal async As Boolean = False)
@@ -17,15 +16,13 @@ Public Class XmlHttp
     End Sub
 
     Public Sub setRequestHeader(ByVal name As String, ByVal value As String)
-        ' HttpWebRequest refuses restricted headers such as If-Modified-Since; it keeps no cache.
-        If Not WebHeaderCollection.IsRestricted(name) Then headers(name) = value
+        ' Keeps nothing: the lobby only sets If-Modified-Since, which HttpWebRequest refuses as a plain header.
     End Sub
 
     Public Sub Send()
         ' New Uri escapes the spaces and the Chinese text of the address as a browser does.
         Dim request As HttpWebRequest = CType(WebRequest.Create(New Uri(url)), HttpWebRequest)
         request.Method = method.ToUpperInvariant()
-        request.Headers.Add(headers)
         Dim response As WebResponse
         Try
             response = request.GetResponse()
