@@ -58,11 +58,19 @@ Public Module Harness
             uiThread.Join(10000)
             Lobby = Nothing
             pending.Clear()
+            ' The closed lobby's fonts are freed now, while no other thread uses GDI+: freed by the
+            ' finalizer while the next lobby makes its own, libgdiplus has aborted the run.
+            GC.Collect()
+            GC.WaitForPendingFinalizers()
         End If
         For Each name As String In {"RBRnet", "RBRnet22", "RBRnet-ded", "RichardBurnsRally_SSE"}
             For Each p As Process In Process.GetProcessesByName(name)
-                p.Kill()
-                p.WaitForExit(5000)
+                ' One that ended since it was listed (the lobby ends them too) throws; the rest must still go.
+                Try
+                    p.Kill()
+                    p.WaitForExit(5000)
+                Catch e As InvalidOperationException
+                End Try
             Next
         Next
     End Sub
