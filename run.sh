@@ -9,7 +9,8 @@ export MONO_IOMAP=all
 if [ -z "$DISPLAY" ]; then
     ready=$(mktemp)
     Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp >"$ready" 2>/dev/null &
-    trap "kill $!; rm -f $ready" EXIT
+    # Waits for it to end, so that its display is gone before the next run makes one.
+    trap "kill $!; wait $!; rm -f $ready" EXIT
     while [ ! -s "$ready" ]; do sleep 0.1; done
     export DISPLAY=:$(cat "$ready")
 fi
@@ -18,7 +19,15 @@ test)
     dotnet build tests/Tests.vbproj -nologo -v q
     out=tests/bin/Debug/net48
     sh stubs/native/build.sh "$out"
-    cd "$out" && PATH="$PWD/path:$PATH" mono xunit.console.exe Tests.dll -noappdomain -parallel none
+    # timeout runs the tests in a process group of their own and ends it after ten minutes (Mono
+    # has aborted in libgdiplus and then hung); whatever the group still holds after the run, the
+    # stand-ins the tests started, ends with it, so none outlives the run to meet the next one.
+    cd "$out"
+    PATH="$PWD/path:$PATH" timeout -k 10 600 mono xunit.console.exe Tests.dll -noappdomain -parallel none &
+    tests=$!
+    wait $tests || status=$?
+    kill -9 -$tests 2>/dev/null || true
+    exit ${status:-0}
     ;;
 start)
     dotnet build src/1.vbproj -nologo -v q
