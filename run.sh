@@ -6,10 +6,12 @@ set -e
 cd "$(dirname "$0")"
 export MONO_IOMAP=all
 # The lobby needs a screen at least 1000 px wide: the display set, or an Xvfb of its own.
+# -noreset: Xvfb resets when its last client leaves, and libgdiplus's short look at the display
+# (its DPI) just before WinForms connects made that connection fail now and then.
 if [ -z "$DISPLAY" ]; then
     ready=$(mktemp)
-    Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp >"$ready" 2>/dev/null &
-    # Waits for it to end, so that its display is gone before the next run makes one.
+    Xvfb -displayfd 1 -screen 0 1280x1024x24 -nolisten tcp -noreset >"$ready" 2>/dev/null &
+    # Waits for it to end, so that the run leaves no Xvfb behind.
     trap "kill $!; wait $!; rm -f $ready" EXIT
     while [ ! -s "$ready" ]; do sleep 0.1; done
     export DISPLAY=:$(cat "$ready")
