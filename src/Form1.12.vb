@@ -33,9 +33,9 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0) '主要用于测试时报出的错误,
 
         Dim option1$
-        option1 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        option1 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
-        serverlist = GetBody(softweb & "rbr/gamelist.asp?page=" & listpage.Text & option1 & "&mypcname=" & mypcname & "&abc=" & Now(), "GB2312")
+        serverlist = GetBody(softweb & "rbr/gamelist.asp?page=" & listpage.Text & option1 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now(), "GB2312")
         Timerlist.Enabled = True
     End Sub
 
@@ -52,9 +52,9 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0) '主要用于测试时报出的错误,
 
         Dim option1$
-        option1 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        option1 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
-        serverlist = GetBody(softweb & "rbr/gamelist.asp?page=" & listpage.Text & option1 & "&mypcname=" & mypcname & "&abc=" & Now(), "GB2312")
+        serverlist = GetBody(softweb & "rbr/gamelist.asp?page=" & listpage.Text & option1 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now(), "GB2312")
         Timerlist.Enabled = True
     End Sub
 

@@ -22,8 +22,8 @@ Partial Public Class Form1
         PictureBox4.Visible = False
         PictureBox5.Visible = False
         PictureBox6.Visible = False
-        ' j13 stays disabled during the join and is enabled again at the server-error exit and at
-        ' the end.
+        ' j13 stays disabled during the join and is enabled again at the error exits and at the
+        ' end.
         j13.Enabled = False
         ' This timer is stopped before any message box or wait. A modal MsgBox keeps pumping
         ' messages, so a live timer could run this handler again.
@@ -47,13 +47,17 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then
             nickname = Split(nickname, ",")(0)
         End If
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
         ' Appending Now makes the request URL differ on every call.
-        serverhtml = GetBody(softweb & "/rbr/room.asp?menu=sys&syspass=YOUR_SYSPASS&roomid=" + roomid + adminstr & "&mypcname=" & mypcname & "&abc=" + Now, "GB2312")
-        ' Without "roomip:" in the reply the join ends here with the server text shown.
+        serverhtml = GetBody(softweb & "/rbr/room.asp?menu=sys&syspass=YOUR_SYSPASS&roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now, "GB2312")
+        ' Without "roomip:" in the reply the join ends here with the server text shown, and the
+        ' room list, if it is showing, refreshes again.
         If InStr(serverhtml, "roomip:") = 0 Then
             msgboxret = MsgBox("错误提示:SORRY，IP错误，该房间已关闭" & vbCrLf & serverhtml, , "错误提示")
+            j13.Enabled = True
+            ProgressBar1.Visible = False
+            If pagego.Visible = True Then Timer8.Enabled = True
             Exit Sub
         End If
         ' Reply fields have the form "key:value||". For example,
@@ -226,9 +230,9 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then
             nickname = Split(nickname, ",")(0)
         End If
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
         ' Timer7 reloads this room page from now on until roomid is 0.
-        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?roomid=" + roomid + adminstr & "&mypcname=" & mypcname & "&abc=" + Now))
+        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
         Timer7.Enabled = True
 
 
@@ -301,11 +305,11 @@ Partial Public Class Form1
         Dim rbrrunok
         rbrrunok = False
 
-        ' The keys go to whichever window has focus. "+{tab}" is Shift+Tab. In the password,
-        ' characters such as + ^ % ~ and braces are read as SendKeys codes, not as text.
-        If mypro.Responding = True Then
+        ' The keys go to whichever window has focus. "+{tab}" is Shift+Tab. The password is typed
+        ' as it is: SendKeysText braces the characters SendKeys would read as codes.
+        If Not mypro.HasExited AndAlso mypro.Responding = True Then
             If nowroompass <> "" And nowroomrbrset = "yes" Then
-                SendKeys.SendWait("{tab} +{tab}" + nowroompass + "{enter}")
+                SendKeys.SendWait("{tab} +{tab}" + SendKeysText(nowroompass) + "{enter}")
             Else
                 SendKeys.SendWait("{tab} {enter}")
             End If
@@ -398,9 +402,9 @@ Partial Public Class Form1
         End If
 
         ' This string has no leading "&" because it follows "menu=1&" in the URL.
-        adminstr = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        adminstr = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
-        WebBrowser1.Navigate(New System.Uri(softweb & "rbr/online.asp?menu=1&" + adminstr + "&mypcname=" & mypcname))
+        WebBrowser1.Navigate(New System.Uri(softweb & "rbr/online.asp?menu=1&" + adminstr + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     ''' <summary>
@@ -425,8 +429,8 @@ Partial Public Class Form1
         End If
         Dim adminstr As String
         ' Unlike the join request, this reload sends no run flags or mcode.
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname
-        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?comefrom=lobby&roomid=" + roomid + adminstr & "&mypcname=" & mypcname & "&abc=" + Now))
+        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname)
+        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?comefrom=lobby&roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
         WebBrowser2.Refresh()
 
     End Sub

@@ -715,8 +715,8 @@ Partial Public Class Form1
         If InStr(roomname, ",") > 0 Then roomname = Split(roomname, ",")(0)
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
         ' Unlike the list request in Timer8_Tick, this query also sends mcode.
-        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
-        WebBrowser1.Navigate(New Uri(softweb & "rbr/setlan.asp?" & temp2 & "&mypcname=" & mypcname))
+        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        WebBrowser1.Navigate(New Uri(softweb & "rbr/setlan.asp?" & temp2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     ''' <summary>
@@ -732,10 +732,10 @@ Partial Public Class Form1
         If InStr(mypcname, ",") > 0 Then mypcname = Split(mypcname, ",")(0)
         If InStr(roomname, ",") > 0 Then roomname = Split(roomname, ",")(0)
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
-        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
         ' Now is appended so each request URL differs from the previous one. The page number is
         ' read from listpage's text.
-        serverlist = GetBody(softweb & "rbr/gamelist.asp?" & temp2 & "&page=" & listpage.Text & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+        serverlist = GetBody(softweb & "rbr/gamelist.asp?" & temp2 & "&page=" & listpage.Text & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
         ProgressBar1.Value = 60
         ' Timerlist is enabled only after serverlist holds the new response.
         Timerlist.Enabled = True

@@ -18,7 +18,7 @@ Partial Public Class Form1
         StreamWrite = FreeFile()
 
 
-        ' The settings text is assembled only when rbrver contains "2.2".
+        ' Only a version containing "2.2" has settings here; any other writes and starts nothing.
         If InStr(rbrver, "2.2") > 0 Then
 
 
@@ -59,6 +59,8 @@ Partial Public Class Form1
                  + vbCrLf + vbCrLf + "MSG8=Eat my dust!" _
                  + vbCrLf + "MSG9=My car is damaged!"
 
+        Else
+            Exit Sub
         End If
 
 
@@ -76,13 +78,13 @@ Partial Public Class Form1
         ahk.WaitForExit(2000)
         Dim bb1
         bb1 = False
-        If ahk.Responding Then
+        If Not ahk.HasExited AndAlso ahk.Responding Then
             If TextBox5.Text <> "" And CheckBox1.Checked Then
                 ' SendKeys types into whichever window has focus at this moment, so the client's
                 ' window must be in front. "+{tab}" is Shift+Tab and the space presses the focused
-                ' control. Characters such as + ^ % ~ ( ) { } in TextBox5 are read by SendKeys as
-                ' key codes, not typed as text.
-                SendKeys.SendWait("{tab}" & " +{tab}" & TextBox5.Text + "{enter}")
+                ' control. SendKeysText braces the characters SendKeys would read as key codes, so
+                ' TextBox5 is typed as it is.
+                SendKeys.SendWait("{tab}" & " +{tab}" & SendKeysText(TextBox5.Text) + "{enter}")
             Else
                 SendKeys.SendWait("{tab}" & " {enter}")
             End If
@@ -94,7 +96,7 @@ Partial Public Class Form1
             ' The second round of keys is sent only when the first round was. Otherwise the focus
             ' may be somewhere other than the client.
             ahk.WaitForExit(8000)
-            If ahk.Responding Then
+            If Not ahk.HasExited AndAlso ahk.Responding Then
                 SendKeys.SendWait("{tab}" & " ")
             End If
         End If

@@ -43,14 +43,15 @@ Partial Public Class Form1
                     tempfile = tempfile & filename1 & vbCrLf
                 Loop
                 FileClose(filenum1)
-                If racehtm(i) <> Len(tempfile) Then
+                If racehtm(i) <> tempfile.GetHashCode() Then
                     '有新成绩需要上传
-                    racehtm(i) = Len(tempfile)
+                    racehtm(i) = tempfile.GetHashCode()
                     '开始分析HTML中的成绩数据
                     '分赛道
                     If InStr(tempfile, "Race #") > 0 Then
                         '查找版本号
-                        If InStr(tempfile, "2.2") > 0 Then
+                        ' "2.2" counts only on its own, not inside a number such as a split of 2.25.
+                        If System.Text.RegularExpressions.Regex.IsMatch(tempfile, "(?<![\d.])2\.2(?!\d)") Then
                             tempvers = "2.2"
                         Else
                             tempvers = "3.0"
@@ -204,6 +205,8 @@ Partial Public Class Form1
                                     upracedate.Label1.Text = Me.Text
                                     testdate = testdate & vbCrLf & Me.Text
                                 Else
+                                    ' Not recorded as uploaded, so the file is sent again on the next tick.
+                                    racehtm(i) = 0
                                     Me.Text = "同步成绩数据:" & i & ".htm=>失败上传第" & j + 1 & "个赛道数据..  -" & Now()
                                     upracedate.Label7.Text = upracedate.Label6.Text
                                     upracedate.Label6.Text = upracedate.Label5.Text
@@ -244,18 +247,19 @@ Partial Public Class Form1
         testdate = testdate & vbCrLf & "同步成绩数据:上传完成 - " & Now()
         tempfile1 = My.Application.Info.DirectoryPath & "\config.txt"
         filenum1 = FreeFile()
-        mys = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & vbCrLf & "CTRANS:" & CTRANS & vbCrLf & "mypcip:" & mypcip & vbCrLf & testdate
+        mys = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "dedpass:" & dedpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & vbCrLf & "CTRANS:" & CTRANS & vbCrLf & "mypcip:" & mypcip & vbCrLf & testdate
         FileOpen(filenum1, tempfile1, OpenMode.Output)
         PrintLine(filenum1, mys)
         FileClose(filenum1)
         Exit Sub
 
 testerror:
+        FileClose(filenum1)
         Me.Text = "同步成绩数据错误中止 - " & Now()
         testdate = testdate & vbCrLf & Me.Text
         tempfile1 = My.Application.Info.DirectoryPath & "\config.txt"
         filenum1 = FreeFile()
-        mys = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & vbCrLf & "CTRANS:" & CTRANS & vbCrLf & "mypcip:" & mypcip & vbCrLf & testdate
+        mys = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "dedpass:" & dedpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & vbCrLf & "CTRANS:" & CTRANS & vbCrLf & "mypcip:" & mypcip & vbCrLf & testdate
         FileOpen(filenum1, tempfile1, OpenMode.Output)
         PrintLine(filenum1, mys)
         FileClose(filenum1)

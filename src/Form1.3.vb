@@ -24,14 +24,14 @@ Partial Public Class Form1
             nickname = Split(nickname, ",")(0)
         End If
         Dim tmpvar As String
-        ' The values are joined as they are, with no URL encoding. An &, = or # inside roomname,
-        ' nickname or mypcname would therefore change how the page splits the query.
-        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        ' roomname, nickname and mypcname are URL-encoded, so an &, = or # inside them stays part
+        ' of the value when the page splits the query.
+        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
         WebBrowser1.BringToFront()
         ' softweb must be an absolute URL ending in "/", because "rbr/" is appended directly. A
         ' relative or empty softweb makes New Uri throw UriFormatException before any navigation
         ' happens.
-        WebBrowser1.Navigate(New Uri(softweb + "rbr/adminlogin.asp?" & tmpvar + "&mypcname=" & mypcname))
+        WebBrowser1.Navigate(New Uri(softweb + "rbr/adminlogin.asp?" & tmpvar + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
 
@@ -188,10 +188,10 @@ Partial Public Class Form1
         ' hidden panel controls.
         WebBrowser1.Visible = True
         Dim tmpvar As String
-        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
         WebBrowser1.BringToFront()
         ' menu=1 selects the page section. b32 and b42 send 3 and 4 to the same default.asp.
-        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=1&" & tmpvar + "&mypcname=" & mypcname))
+        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=1&" & tmpvar + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     Private Sub b21_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b21.MouseDown
@@ -467,8 +467,8 @@ Partial Public Class Form1
         End If
         Dim tmpvar As String
         ' This query has exactly the same parameters as menus 1 and 3. Only menu 4 adds mcode.
-        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
-        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=3&" & tmpvar + "&mypcname=" & mypcname))
+        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=3&" & tmpvar + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     Private Sub b41_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b41.MouseDown
@@ -606,8 +606,8 @@ Partial Public Class Form1
         Dim tmpvar As String
         ' mcode is placed in the middle of the query, before mypcname. The page can only tell the
         ' parameters apart by name, so their order here does not matter to it.
-        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
-        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=4&" & tmpvar + "&mypcname=" & mypcname))
+        tmpvar = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        WebBrowser1.Navigate(New Uri(softweb + "rbr/default.asp?menu=4&" & tmpvar + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     ''' <summary>

@@ -115,11 +115,11 @@ Partial Public Class Form1
 			If InStr(nickname, ",") > 0 Then
 				nickname = Split(nickname, ",")(0)
 			End If
-			' The values are joined as they stand. "rbr/baomin.asp?" is appended to softweb with
+			' The names are URL-encoded. "rbr/baomin.asp?" is appended to softweb with
 			' no separator in between. New System.Uri throws a UriFormatException if the joined
 			' text is not an absolute URI.
-			query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
-			WebBrowser1.Navigate(New System.Uri(softweb & "rbr/baomin.asp?" & query & "&mypcname=" & mypcname))
+			query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+			WebBrowser1.Navigate(New System.Uri(softweb & "rbr/baomin.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 		End If
 	End Sub
 	
@@ -703,8 +703,8 @@ Partial Public Class Form1
 			If InStr(nickname, ",") > 0 Then
 				nickname = Split(nickname, ",")(0)
 			End If
-			query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
-			WebBrowser1.Navigate(New System.Uri(softweb & "rbr/myrace.asp?" & query & "&mypcname=" & mypcname))
+			query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+			WebBrowser1.Navigate(New System.Uri(softweb & "rbr/myrace.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 		End If
 	End Sub
 	
@@ -845,8 +845,8 @@ Partial Public Class Form1
 		If InStr(nickname, ",") > 0 Then
 			nickname = Split(nickname, ",")(0)
 		End If
-		query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
-		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/download.asp?" & query & "&mypcname=" & mypcname))
+		query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/download.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 	End Sub
 	Private Sub Command1_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Command1.Click
 	End Sub

@@ -58,10 +58,10 @@ Partial Public Class Form1
 				If InStr(nickname, ",") > 0 Then
 					nickname = Split(nickname, ",")(0)
 				End If
-				mv = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+				mv = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
 				' softweb must be an absolute address ending in "/", because "rbr/..." is appended
 				' directly after it.
-				WebBrowser1.Navigate(New System.Uri(softweb & "rbr/baomin.asp?" & mv & "&mypcname=" & mypcname))
+				WebBrowser1.Navigate(New System.Uri(softweb & "rbr/baomin.asp?" & mv & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 				' The sign-up page opens first. Without a user id, the Form2 dialog then blocks
 				' until it is closed.
 				If uid = "" Then
@@ -90,9 +90,9 @@ Partial Public Class Form1
 		End If
 		WebBrowser1.BringToFront()
 
-		mv = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+		mv = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
 
-		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mvlist.asp?" & mv & "&mypcname=" & mypcname))
+		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mvlist.asp?" & mv & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 	End Sub
 
 	Public Sub dgsfdfsdcx_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
@@ -110,9 +110,9 @@ Partial Public Class Form1
 		End If
 
 		' Starts with "&" because rid is already the first query parameter in the address below.
-		mv = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+		mv = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
 
-		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mymv.asp?rid=" & raceid & mv & "&mypcname=" & mypcname))
+		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mymv.asp?rid=" & raceid & mv & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 	End Sub
 
 	Public Sub dsgsasdf_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)

@@ -77,15 +77,17 @@ Partial Public Class Form1
 
         Dim file_number As Integer
         file_number = FreeFile()
-        FileOpen(file_number, config_file, OpenMode.Input)
+        If Len(Dir(config_file)) > 0 Then
+            FileOpen(file_number, config_file, OpenMode.Input)
 
-        While Not (EOF(file_number))
-            buf = LineInput(file_number)
+            While Not (EOF(file_number))
+                buf = LineInput(file_number)
 
-            config = config & buf & Chr(13) & Chr(10)
+                config = config & buf & Chr(13) & Chr(10)
 
-        End While
-        FileClose(file_number)
+            End While
+            FileClose(file_number)
+        End If
 
         If InStr(config, ":") > 0 Then
             txt_config = Split(config, Chr(13) & Chr(10))
@@ -263,6 +265,9 @@ Partial Public Class Form1
                     rbrpass = Split(txt_config(icon1), "rbrpass:")(1)
 
                 End If
+                If InStr(txt_config(icon1), "dedpass:") > 0 Then
+                    dedpass = Split(txt_config(icon1), "dedpass:")(1)
+                End If
                 If InStr(txt_config(icon1), "bbsname:") > 0 Then
                     bbsname = Split(txt_config(icon1), "bbsname:")(1)
 
@@ -342,10 +347,10 @@ Partial Public Class Form1
         End If
 
 
-        Dim U_tmp As String = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & _
-            CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        Dim U_tmp As String = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & _
+            CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
 
-        Dim ab As String = GetBody(softweb & "rbr/alllow.asp?" & U_tmp & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+        Dim ab As String = GetBody(softweb & "rbr/alllow.asp?" & U_tmp & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
         If InStr(ab, "howallonline:") > 0 Then
             Label11.Text = "USER:" & Split(Split(ab, "howallonline:")(1), "||")(0)
         End If
@@ -370,7 +375,7 @@ Partial Public Class Form1
         End If
         If InStr(ab, "||") > 0 Then
             alllow = ab
-            WebBrowser1.Navigate(New System.Uri(softweb & "rbr/default.asp?" & U_tmp & "&mypcname=" & mypcname & "&mcode=" & mcode))
+            WebBrowser1.Navigate(New System.Uri(softweb & "rbr/default.asp?" & U_tmp & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&mcode=" & mcode))
         Else
             image4.Visible = True
             image4.BringToFront()
@@ -407,7 +412,7 @@ Partial Public Class Form1
         Next
         Dim strHostName As String = Dns.GetHostName()
         Dim Ip As IPAddress() = Dns.GetHostEntry(strHostName).AddressList
-        mypcip = Ip(0).ToString
+        mypcip = If(Ip.FirstOrDefault(Function(a) a.AddressFamily = Sockets.AddressFamily.InterNetwork), Ip(0)).ToString
         NowipToolStripMenuItem.Text = "当前:" & mypcip
         BeforeipToolStripMenuItem.Text = "上次:" & mypcip2
         If mypcip <> mypcip2 Then

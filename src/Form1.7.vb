@@ -35,7 +35,7 @@ Partial Public Class Form1
             If VB6.PixelsToTwipsY(Me.Height) < 10950 Then Me.Height = CInt(VB6.TwipsToPixelsY(10950))
             ' A browser top of 2765 twips marks the layout where the browser stretches with the
             ' form. Otherwise it keeps a fixed 12625 by 7775 twip size.
-            If VB6.PixelsToTwipsY(Me.WebBrowser1.Top) = 2765 Then
+            If Me.WebBrowser1.Top = CInt(VB6.TwipsToPixelsY(2765)) Then
                 Me.WebBrowser1.Width = CInt(VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 2725))
                 Me.WebBrowser1.Height = CInt(VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 3225))
             Else
@@ -114,7 +114,7 @@ Partial Public Class Form1
         mfile = FreeFile()
         ' config.txt is rewritten in full as key:value lines. The CCAR and CTRANS read above are
         ' saved here.
-        Myline = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & _
+        Myline = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "dedpass:" & dedpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & _
         "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & "" & vbCrLf & "CTRANS:" & CTRANS & "" & vbCrLf & "mypcip:" & mypcip
         ' OpenMode.Output truncates the existing file.
         FileOpen(mfile, mystr, OpenMode.Output)
@@ -152,10 +152,10 @@ Partial Public Class Form1
         If InStr(Me.nickname, ",") > 0 Then
             Me.nickname = Split(Me.nickname, ",")(0)
         End If
-        Dim sdata As String = "room=" & Me.roomnumber & "&roomer=" & Me.roomer & "&roomname=" & Me.roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & _
-        Me.nickname & "&rbrisrun=" & Me.rbrisrun & "&rbrnetisrun=" & Me.rbrnetisrun
+        Dim sdata As String = "room=" & Me.roomnumber & "&roomer=" & Me.roomer & "&roomname=" & Net.WebUtility.UrlEncode(Me.roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & _
+        Net.WebUtility.UrlEncode(Me.nickname) & "&rbrisrun=" & Me.rbrisrun & "&rbrnetisrun=" & Me.rbrnetisrun
         ' Appending the current time as a123 makes each request URL different, so the page is
         ' loaded again rather than reused.
-        Me.WebBrowser1.Navigate(New Uri(Me.softweb & "rbr/default.asp?" & sdata & "&mypcname=" & Me.mypcname & "&a123=" & Now))
+        Me.WebBrowser1.Navigate(New Uri(Me.softweb & "rbr/default.asp?" & sdata & "&mypcname=" & Net.WebUtility.UrlEncode(Me.mypcname) & "&a123=" & Now))
     End Sub
 End Class

@@ -30,8 +30,8 @@ Partial Public Class Form1
             roomname = TextBox3.Text
         End If
         If Count = 0 Then
-            ' Any text containing "3." or "2." passes, for example "RBRnet 2.2 Server".
-            If InStr(ComboBox1.Text, "3.", ) = 0 And InStr(ComboBox1.Text, "2.") = 0 Then
+            ' Any text containing "3." or "2.2" passes, for example "RBRnet 2.2 Server".
+            If InStr(ComboBox1.Text, "3.", ) = 0 And InStr(ComboBox1.Text, "2.2") = 0 Then
                 ERROR_M += "RBRnet版本错误，目前只支持2.2和3.x版本；"
             End If
         End If
@@ -155,14 +155,14 @@ Partial Public Class Form1
             Dim BODYDATA As String
             ' This holds roomer's value from before this click. The new value is assigned only
             ' after success.
-            BODYDATA = "&room=" & roomnumber & "&roomer=" & roomer & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&pnum=" & ListBox1.Text & "&mcode=" & mcode & "&inyougo=" & INYOUGO & "&getout=" & GETOUT & "&md5text=" & MD5TEXT & "&mapmodc=" & CheckBox2.Checked & "&carmodc=" & CheckBox3.Checked & "&mypcname=" & mypcname
+            BODYDATA = "&room=" & roomnumber & "&roomer=" & roomer & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&pnum=" & ListBox1.Text & "&mcode=" & mcode & "&inyougo=" & Net.WebUtility.UrlEncode(INYOUGO) & "&getout=" & GETOUT & "&md5text=" & MD5TEXT & "&mapmodc=" & CheckBox2.Checked & "&carmodc=" & CheckBox3.Checked & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)
             If Count = 0 Then
                 BODYDATA = BODYDATA & "&whatserver=0"
             Else
                 BODYDATA = BODYDATA & "&whatserver=1"
             End If
             ' The current time appended as "abc" makes every request URL different.
-            serverhtml = GetBody(softweb & "/rbr/room_add.asp?roomname=" & roomname & "&pcport=" & pcport & "&nickname=" & nickname & "&rbrver=" & rbrver & "&rbrsetpass=" & RBRSETPASS & "&roompass=" & TextBox5.Text & "&roomintro=" & roomintro & BODYDATA & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+            serverhtml = GetBody(softweb & "/rbr/room_add.asp?roomname=" & Net.WebUtility.UrlEncode(roomname) & "&pcport=" & pcport & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrver=" & rbrver & "&rbrsetpass=" & RBRSETPASS & "&roompass=" & Net.WebUtility.UrlEncode(TextBox5.Text) & "&roomintro=" & Net.WebUtility.UrlEncode(roomintro) & BODYDATA & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
             ProgressBar1.Value = 60
             ERROR_M = ""
             ' A reply without "roomid:" is shown whole to the user.
@@ -266,7 +266,7 @@ Partial Public Class Form1
 
                 Button4.Enabled = (True)
 
-                WebBrowser2.Navigate(New Uri(softweb & "rbr/room.asp?roomid=" & roomid & BODYDATA & "&mypcname=" & mypcname))
+                WebBrowser2.Navigate(New Uri(softweb & "rbr/room.asp?roomid=" & roomid & BODYDATA & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
                 ProgressBar1.Value = 90
                 If Count = 0 Then
                     iamroomer = True
@@ -309,7 +309,9 @@ Partial Public Class Form1
                     ' Maps is appended directly after the Count value, with no separator in
                     ' between.
                     outmsg = "[MAIN]" & vbCrLf & "PNUM=" & ListBox1.Text & vbCrLf & "GNAME=RBRnet 2.2 Server" & vbCrLf & "NAME=" & nickname & vbCrLf & "HOST=localhost" & vbCrLf & "PORT=" & pcport & vbCrLf & "PUBLIC=0" & vbCrLf & "JQ=1" & vbCrLf & "GHOSTS=0" & vbCrLf & "CHEAT=0" & vbCrLf & "INTERVAL=100" & vbCrLf & "COMPRESS=0" & vbCrLf & "CLOCK=1" & vbCrLf & "VOTE=1" & vbCrLf & "SAUTO=1" & vbCrLf & "SRATE=25" & vbCrLf & "[GAME]" & vbCrLf & "PENALTY=0" & vbCrLf & "SETUP=1" & vbCrLf & "[MAPS]" & vbCrLf & "Count=" & Count & Maps & vbCrLf & "[DEDICATED]" & vbCrLf & "TIMEFSTART=60" & vbCrLf & "TIMESTART=60" & vbCrLf & "TIMEEND=180" & vbCrLf & "MINPLAYERS=1"
-                    If InStr(nickname, "racer0001") > 0 Or nickname = "tortatec" Then
+                    If dedpass <> "" Then
+                        outmsg += vbCrLf & "PASSWORD=" & dedpass
+                    ElseIf InStr(nickname, "racer0001") > 0 Or nickname = "tortatec" Then
                         outmsg += vbCrLf & "PASSWORD=CHANGE_ME"
                     Else
                         outmsg += vbCrLf & "PASSWORD=admin"
@@ -343,11 +345,11 @@ Partial Public Class Form1
                 ' SendKeys types into whichever window has focus, so the launched program must
                 ' already be in front. "+{tab}" is Shift+Tab, and the leading space is a real
                 ' keystroke.
-                If rbrserver.Responding = True Then '按TAB+回车+按TAB+按回车,进入RBRNET3大厅，有房间密码
+                If Not rbrserver.HasExited AndAlso rbrserver.Responding = True Then '按TAB+回车+按TAB+按回车,进入RBRNET3大厅，有房间密码
                     ' The room password is typed only when the password box is checked and not
                     ' empty.
                     If TextBox5.Text <> "" And CheckBox1.Checked = True Then
-                        SendKeys.SendWait(" +{tab}" & TextBox5.Text & "{enter}")
+                        SendKeys.SendWait(" +{tab}" & SendKeysText(TextBox5.Text) & "{enter}")
                     Else
                         SendKeys.SendWait(" {enter}")
                     End If
@@ -359,7 +361,7 @@ Partial Public Class Form1
                 ' seconds.
                 If OKROOMER = True And iamroomer = True Then
                     rbrserver.WaitForExit(6000)
-                    If rbrserver.Responding = True Then
+                    If Not rbrserver.HasExited AndAlso rbrserver.Responding = True Then
                         SendKeys.SendWait("{tab}{tab}{tab}{tab}{tab} ")
                     End If
                 End If

@@ -49,11 +49,11 @@ Partial Public Class Form1
         p.WaitForExit(2000)
         Dim recallbk As Object
         recallbk = False
-        If p.Responding Then
+        If Not p.HasExited AndAlso p.Responding Then
             If TextBox5.Text <> "" And CheckBox1.Checked Then
                 ' SendKeys types into whatever window has focus. Space, then Shift+Tab back to the
                 ' password box, then the password and Enter.
-                SendKeys.SendWait(" +{tab}" & TextBox5.Text & "{enter}")
+                SendKeys.SendWait(" +{tab}" & SendKeysText(TextBox5.Text) & "{enter}")
             Else
                 SendKeys.SendWait(" {enter}")
             End If
@@ -63,7 +63,7 @@ Partial Public Class Form1
         ProgressBar1.Value = 97
         If recallbk = True And iamser = False Then
             p.WaitForExit(6000) '等6秒，手动密码
-            If p.Responding Then
+            If Not p.HasExited AndAlso p.Responding Then
                 ' Five tabs and a space are sent only on the joining side, after the 6 second
                 ' wait.
                 SendKeys.SendWait("{tab}{tab}{tab}{tab}{tab} ")
@@ -84,9 +84,9 @@ Partial Public Class Form1
 
             Dim serverhtml2 As Object
             Dim sendstr2 As String
-            sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+            sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
             ' Now is appended as abc, so the URL differs on every call.
-            serverhtml = GetBody(softweb & "/rbr/alllow.asp?menu=allexitrbr&roomid=" & roomid & sendstr2 & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+            serverhtml = GetBody(softweb & "/rbr/alllow.asp?menu=allexitrbr&roomid=" & roomid & sendstr2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
             If InStr(serverhtml, "||") > 0 Then
                 alllow = serverhtml
                 serverhtml2 = MsgBox("全部人[强制退出游戏]命令已发出，所有人在20秒内会陆续收到系统命令并执行...", MsgBoxStyle.OkOnly, "成功提示 ...")
@@ -225,10 +225,10 @@ Partial Public Class Form1
 
         Dim serverhtml2 As Object
         Dim sendstr2 As String
-        sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & roomname & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & nickname & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
         ' Any response containing "||" counts as success. Otherwise nothing below is reset or
         ' killed, and only the error box is shown.
-        serverhtml = GetBody(softweb & "/rbr/alllow.asp?menu=killroom&roomid=" & roomid & sendstr2 & "&mypcname=" & mypcname & "&abc=" & Now, "GB2312")
+        serverhtml = GetBody(softweb & "/rbr/alllow.asp?menu=killroom&roomid=" & roomid & sendstr2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
         If InStr(serverhtml, "||") > 0 Then
             alllow = serverhtml
             ' Timer6 stays off after leaving the room, because nothing in this method turns it
@@ -245,7 +245,7 @@ Partial Public Class Form1
             roomnumber = ""
             ' sendstr2 was built before the room fields were cleared, so the page still receives
             ' the room being left.
-            WebBrowser1.Navigate(New Uri(softweb & "rbr/default.asp?" & sendstr2 & "&mypcname=" & mypcname & "&mcode=" & mcode))
+            WebBrowser1.Navigate(New Uri(softweb & "rbr/default.asp?" & sendstr2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&mcode=" & mcode))
             WebBrowser1.Visible = True
             WebBrowser1.BringToFront()
             inputuid.Enabled = True

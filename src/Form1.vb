@@ -171,6 +171,8 @@ Partial Public Class Form1
     Public testdate As String ''检查是否为最新版用的
     Public adminlist As String
     Public rbrpass As String
+    ''' <summary>The dedicated server's admin password (config.txt's dedpass); empty keeps the built-in one.</summary>
+    Public dedpass As String
     Public bbsname As String
     Public alllow As String
     Public isadmin As Short

@@ -14,6 +14,10 @@ Module Module1
         GetBody = BytesToBstr(GetBody, Coding)
         Http = Nothing
     End Function
+    ' Puts the characters SendKeys reads as codes (+ ^ % ~ ( ) { } [ ]) in braces, so the text is typed as it is.
+    Function SendKeysText(ByVal value As String) As String
+        SendKeysText = System.Text.RegularExpressions.Regex.Replace(value, "[+^%~(){}\[\]]", "{$0}")
+    End Function
     Function BytesToBstr(ByVal strBody, ByVal CodeBase)
         Dim objstream
         objstream = CreateObject("Adodb.Stream")

@@ -28,12 +28,12 @@ Public Module Harness
         server.Start()
     End Function
 
-    ''' <summary>Starts a new lobby from the shipped config.txt, with this machine's server.</summary>
-    Public Function Start(Optional ByVal nickname As String = "driver1") As Form1
+    ''' <summary>Starts a new lobby from the shipped config.txt, with this machine's server and any further settings lines.</summary>
+    Public Function Start(Optional ByVal nickname As String = "driver1", Optional ByVal settings As String = "") As Form1
         [Stop]()
         Dim config As String = File.ReadAllText(Path.Combine(Folder, "../../../../src/config.txt"))
         config = config.Replace("http://127.0.0.1:8350/", Softweb).Replace("nickname:driver1", "nickname:" & nickname)
-        File.WriteAllText(Path.Combine(Folder, "config.txt"), config.Replace("GPATH:", "GPATH:" & Folder & "game\RichardBurnsRally_SSE.exe"))
+        File.WriteAllText(Path.Combine(Folder, "config.txt"), config.Replace("GPATH:", "GPATH:" & Folder & "game\RichardBurnsRally_SSE.exe") & settings)
         Do While Page("rbr/gamelist.asp?page=1").Contains("roomid:")
             Page("rbr/alllow.asp?menu=killroom&roomid=" & Between(Page("rbr/gamelist.asp?page=1"), "roomid:", "||"))
         Loop

@@ -111,11 +111,17 @@ Public Class LobbyTests
     <Fact>
     Public Sub ResultsSyncUploadsADumpOnce()
         Dim f As Form1 = Start()
-        File.WriteAllText(Path.Combine(Folder, "1.htm"), "Race #1<tr>" & String.Concat(Enumerable.Range(1, 16).Select(Function(i) "<td><font size=2>&nbsp;c" & i & "</font></td>")))
+        File.WriteAllText(Path.Combine(Folder, "1.htm"), "Race #1<tr>" & String.Concat(Enumerable.Range(1, 16).Select(Function(i) "<td><font size=2>&nbsp;" & If(i = 9, "2.25,5-R3", "c" & i) & "</font></td>")))
         Dim uploaded As Integer = LobbyServer.Server.Results.Count
+        ' The server takes results from referees only: a refused upload is tried again on the next tick.
+        Ui(Sub() f.nickname = "guest")
+        Raise(f.uprace, "OnTick")
+        Assert.Equal(uploaded, LobbyServer.Server.Results.Count)
+        Ui(Sub() f.nickname = "driver1")
         Raise(f.uprace, "OnTick")
         Assert.Equal(uploaded + 1, LobbyServer.Server.Results.Count)
-        Assert.StartsWith("c8|c9|c10|", LobbyServer.Server.Results.Last())
+        ' A split time of 2.25 does not make a 3.0 dump a 2.2 one.
+        Assert.StartsWith("c8|2.25,5-R3|c10|c11|c12|c13|c14|c15|c16|3.0|", LobbyServer.Server.Results.Last())
         Raise(f.uprace, "OnTick")
         File.Delete(Path.Combine(Folder, "1.htm"))
         Assert.Equal(uploaded + 1, LobbyServer.Server.Results.Count)
@@ -142,7 +148,7 @@ Public Class LobbyTests
 
     <Fact>
     Public Sub TracksBuildADedicatedServer()
-        Dim f As Form1 = Start()
+        Dim f As Form1 = Start(settings:="dedpass:s3cret" & vbCrLf)
         Raise(f.b62, "OnClick")
         Raise(f.PictureBox3, "OnMouseDown")
         Ui(Sub()
@@ -156,19 +162,36 @@ Public Class LobbyTests
                f.TextBox3.Text = "ded"
            End Sub)
         Raise(f.Button1, "OnClick")
-        Assert.Contains("[MAPS]" & vbCrLf & "Count=2" & vbCrLf & "[MAP0]", File.ReadAllText(Path.Combine(Folder, "RBRnet-ded.ini")))
+        Dim ded As String = File.ReadAllText(Path.Combine(Folder, "RBRnet-ded.ini"))
+        Assert.Contains("[MAPS]" & vbCrLf & "Count=2" & vbCrLf & "[MAP0]", ded)
+        Assert.Contains("PASSWORD=s3cret" & vbCrLf, ded)
         Assert.Contains("roomname:ded||", Rooms())
         Assert.NotNull(WaitFor(Function() Running("RBRnet-ded")))
+        Dim ini As String = Path.Combine(Folder, "RBRnet.ini")
+        Raise(f.Button6, "OnClick")
+        Assert.Contains("GNAME=RBRnet 2.2 Server", File.ReadAllText(ini))
+        Assert.NotNull(WaitFor(Function() Running("RBRnet22")))
+        ' Any other version has no client settings: none are written and nothing starts.
+        File.Delete(ini)
+        Ui(Sub() f.rbrver = "RBRnet 3.0 Server")
+        Raise(f.Button6, "OnClick")
+        Assert.False(File.Exists(ini))
     End Sub
 
     <Fact>
     Public Sub CreatingARoomWritesRBRnetIniAndStartsTheAddOn()
         Dim f As Form1 = Start()
-        OpenSettings(f, "房间一")
+        OpenSettings(f, "房间一 & 二 #1")
+        Ui(Sub()
+               f.TextBox2.Text = "Tom&Jerry"
+               f.TextBox5.Text = "p&w#1"
+           End Sub)
         Raise(f.Button1, "OnClick")
-        Assert.Contains("roomname:房间一||", Rooms())
+        Assert.Contains("roomname:房间一 & 二 #1||", Rooms())
+        Assert.Contains("roompass:p&w#1||", Rooms())
+        Assert.Contains("roomer:Tom&Jerry||", Rooms())
         Dim ini As String = File.ReadAllText(Path.Combine(Folder, "RBRnet.ini"))
-        Assert.Contains("GNAME=RBRnet 3.0 Server" & vbCrLf & "NAME=driver1" & vbCrLf & "PORT=2005", ini)
+        Assert.Contains("GNAME=RBRnet 3.0 Server" & vbCrLf & "NAME=Tom&Jerry" & vbCrLf & "PORT=2005", ini)
         Assert.NotNull(WaitFor(Function() Running("RBRnet")))
         Ui(Sub() f.ComboBox1.Text = "RBRnet 2.2 Server")
         Raise(f.Button1, "OnClick")
@@ -177,10 +200,15 @@ Public Class LobbyTests
     End Sub
 
     <Fact>
-    Public Sub EmptyRoomNameIsRefusedWithoutARequest()
+    Public Sub WrongRoomSettingsAreRefusedWithoutARequest()
         Dim f As Form1 = Start()
         OpenSettings(f, "")
         Assert.Contains("房间名不能为空", Closes(Opens(Sub() Raise(f.Button1, "OnClick"))))
+        Ui(Sub()
+               f.TextBox3.Text = "old"
+               f.ComboBox1.Text = "RBRnet 2.0 Server"
+           End Sub)
+        Assert.Contains("RBRnet版本错误", Closes(Opens(Sub() Raise(f.Button1, "OnClick"))))
         Assert.DoesNotContain("roomid:", Rooms())
     End Sub
 
@@ -213,6 +241,7 @@ Public Class LobbyTests
         OpenRoomList(f)
         Page("rbr/alllow.asp?menu=killroom&roomid=" & id)
         Assert.Contains("该房间已关闭", Closes(Opens(Sub() Raise(f.j13, "OnClick"))))
+        Ui(Sub() Assert.True(f.j13.Enabled And Not f.ProgressBar1.Visible And f.Timer8.Enabled))
         Page("rbr/room_add.asp?roomname=full&rbrver=RBRnet%203.0%20Server&whatserver=0&pnum=1")
         Raise(f.Timer8, "OnTick")
         WaitFor(Function() f.j16.Text.Contains("full"))
