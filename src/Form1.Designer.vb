@@ -40,13 +40,13 @@ Partial Class Form1
         Me.d2 = New System.Windows.Forms.RadioButton
         Me.d3 = New System.Windows.Forms.RadioButton
         Me.MainMenu1 = New System.Windows.Forms.MenuStrip
-        Me.sfgsds = New System.Windows.Forms.ToolStripMenuItem
-        Me.sfdfgsfdh = New System.Windows.Forms.ToolStripMenuItem
-        Me.fdgasfd = New System.Windows.Forms.ToolStripMenuItem
+        Me.mainmenu = New System.Windows.Forms.ToolStripMenuItem
+        Me.homepage = New System.Windows.Forms.ToolStripMenuItem
+        Me.rules = New System.Windows.Forms.ToolStripMenuItem
         Me.FindgamewhereToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.inputuid = New System.Windows.Forms.ToolStripMenuItem
         Me.ShowonlineToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.sdf2 = New System.Windows.Forms.ToolStripMenuItem
+        Me.quit = New System.Windows.Forms.ToolStripMenuItem
         Me.SetnicknameToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RunmeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RBRnetToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -70,17 +70,17 @@ Partial Class Form1
         Me.BudinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CmodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CamhackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.help23 = New System.Windows.Forms.ToolStripMenuItem
+        Me.help = New System.Windows.Forms.ToolStripMenuItem
         Me.readme = New System.Windows.Forms.ToolStripMenuItem
         Me.forsoft = New System.Windows.Forms.ToolStripMenuItem
         Me.LiuyanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.fordesign = New System.Windows.Forms.ToolStripMenuItem
-        Me.hgjdhfs = New System.Windows.Forms.ToolStripMenuItem
+        Me.separator1 = New System.Windows.Forms.ToolStripMenuItem
         Me.adminlogin = New System.Windows.Forms.ToolStripMenuItem
         Me.UpracedateToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.sfsdfsdfsf = New System.Windows.Forms.ToolStripMenuItem
+        Me.separator2 = New System.Windows.Forms.ToolStripMenuItem
         Me.updatesoft = New System.Windows.Forms.ToolStripMenuItem
-        Me.Sdf234ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.separator3 = New System.Windows.Forms.ToolStripMenuItem
         Me.HowtosetlanToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.NowipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BeforeipToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -812,34 +812,34 @@ Partial Class Form1
         '
         'MainMenu1
         '
-        Me.MainMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.sfgsds, Me.RunmeToolStripMenuItem, Me.volToolStripMenuItem, Me.BudinToolStripMenuItem, Me.help23, Me.ToolStripMenuItem12})
+        Me.MainMenu1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.mainmenu, Me.RunmeToolStripMenuItem, Me.volToolStripMenuItem, Me.BudinToolStripMenuItem, Me.help, Me.ToolStripMenuItem12})
         Me.MainMenu1.Location = New System.Drawing.Point(0, 0)
         Me.MainMenu1.Name = "MainMenu1"
         Me.MainMenu1.Size = New System.Drawing.Size(1016, 24)
         Me.MainMenu1.TabIndex = 144
         '
-        'sfgsds
+        'mainmenu
         '
-        Me.sfgsds.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.sfdfgsfdh, Me.fdgasfd, Me.FindgamewhereToolStripMenuItem, Me.inputuid, Me.ShowonlineToolStripMenuItem, Me.sdf2, Me.SetnicknameToolStripMenuItem})
-        Me.sfgsds.Enabled = False
-        Me.sfgsds.Name = "sfgsds"
-        Me.sfgsds.Size = New System.Drawing.Size(53, 20)
-        Me.sfgsds.Text = "主菜单"
+        Me.mainmenu.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.homepage, Me.rules, Me.FindgamewhereToolStripMenuItem, Me.inputuid, Me.ShowonlineToolStripMenuItem, Me.quit, Me.SetnicknameToolStripMenuItem})
+        Me.mainmenu.Enabled = False
+        Me.mainmenu.Name = "mainmenu"
+        Me.mainmenu.Size = New System.Drawing.Size(53, 20)
+        Me.mainmenu.Text = "主菜单"
         '
-        'sfdfgsfdh
+        'homepage
         '
-        Me.sfdfgsfdh.Name = "sfdfgsfdh"
-        Me.sfdfgsfdh.ShortcutKeys = System.Windows.Forms.Keys.F2
-        Me.sfdfgsfdh.Size = New System.Drawing.Size(166, 22)
-        Me.sfdfgsfdh.Text = "显示首页"
+        Me.homepage.Name = "homepage"
+        Me.homepage.ShortcutKeys = System.Windows.Forms.Keys.F2
+        Me.homepage.Size = New System.Drawing.Size(166, 22)
+        Me.homepage.Text = "显示首页"
         '
-        'fdgasfd
+        'rules
         '
-        Me.fdgasfd.Name = "fdgasfd"
-        Me.fdgasfd.ShortcutKeys = System.Windows.Forms.Keys.F3
-        Me.fdgasfd.Size = New System.Drawing.Size(166, 22)
-        Me.fdgasfd.Text = "比赛规则"
-        Me.fdgasfd.Visible = False
+        Me.rules.Name = "rules"
+        Me.rules.ShortcutKeys = System.Windows.Forms.Keys.F3
+        Me.rules.Size = New System.Drawing.Size(166, 22)
+        Me.rules.Text = "比赛规则"
+        Me.rules.Visible = False
         '
         'FindgamewhereToolStripMenuItem
         '
@@ -860,12 +860,12 @@ Partial Class Form1
         Me.ShowonlineToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.ShowonlineToolStripMenuItem.Text = "在线列表"
         '
-        'sdf2
+        'quit
         '
-        Me.sdf2.Name = "sdf2"
-        Me.sdf2.ShortcutKeys = System.Windows.Forms.Keys.F11
-        Me.sdf2.Size = New System.Drawing.Size(166, 22)
-        Me.sdf2.Text = "退出"
+        Me.quit.Name = "quit"
+        Me.quit.ShortcutKeys = System.Windows.Forms.Keys.F11
+        Me.quit.Size = New System.Drawing.Size(166, 22)
+        Me.quit.Text = "退出"
         '
         'SetnicknameToolStripMenuItem
         '
@@ -1017,13 +1017,13 @@ Partial Class Form1
         Me.CamhackToolStripMenuItem.Size = New System.Drawing.Size(184, 22)
         Me.CamhackToolStripMenuItem.Text = "宽屏补丁(游戏中按*)"
         '
-        'help23
+        'help
         '
-        Me.help23.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.readme, Me.forsoft, Me.LiuyanToolStripMenuItem, Me.fordesign, Me.hgjdhfs, Me.adminlogin, Me.UpracedateToolStripMenuItem, Me.sfsdfsdfsf, Me.updatesoft, Me.Sdf234ToolStripMenuItem, Me.HowtosetlanToolStripMenuItem, Me.NowipToolStripMenuItem, Me.BeforeipToolStripMenuItem})
-        Me.help23.Enabled = False
-        Me.help23.Name = "help23"
-        Me.help23.Size = New System.Drawing.Size(41, 20)
-        Me.help23.Text = "帮助"
+        Me.help.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.readme, Me.forsoft, Me.LiuyanToolStripMenuItem, Me.fordesign, Me.separator1, Me.adminlogin, Me.UpracedateToolStripMenuItem, Me.separator2, Me.updatesoft, Me.separator3, Me.HowtosetlanToolStripMenuItem, Me.NowipToolStripMenuItem, Me.BeforeipToolStripMenuItem})
+        Me.help.Enabled = False
+        Me.help.Name = "help"
+        Me.help.Size = New System.Drawing.Size(41, 20)
+        Me.help.Text = "帮助"
         '
         'readme
         '
@@ -1050,12 +1050,12 @@ Partial Class Form1
         Me.fordesign.Size = New System.Drawing.Size(166, 22)
         Me.fordesign.Text = "关于作者"
         '
-        'hgjdhfs
+        'separator1
         '
-        Me.hgjdhfs.Enabled = False
-        Me.hgjdhfs.Name = "hgjdhfs"
-        Me.hgjdhfs.Size = New System.Drawing.Size(166, 22)
-        Me.hgjdhfs.Text = " ------"
+        Me.separator1.Enabled = False
+        Me.separator1.Name = "separator1"
+        Me.separator1.Size = New System.Drawing.Size(166, 22)
+        Me.separator1.Text = " ------"
         '
         'adminlogin
         '
@@ -1071,12 +1071,12 @@ Partial Class Form1
         Me.UpracedateToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
         Me.UpracedateToolStripMenuItem.Text = "同步成绩"
         '
-        'sfsdfsdfsf
+        'separator2
         '
-        Me.sfsdfsdfsf.Enabled = False
-        Me.sfsdfsdfsf.Name = "sfsdfsdfsf"
-        Me.sfsdfsdfsf.Size = New System.Drawing.Size(166, 22)
-        Me.sfsdfsdfsf.Text = " ------"
+        Me.separator2.Enabled = False
+        Me.separator2.Name = "separator2"
+        Me.separator2.Size = New System.Drawing.Size(166, 22)
+        Me.separator2.Text = " ------"
         '
         'updatesoft
         '
@@ -1084,12 +1084,12 @@ Partial Class Form1
         Me.updatesoft.Size = New System.Drawing.Size(166, 22)
         Me.updatesoft.Text = "在线升级"
         '
-        'Sdf234ToolStripMenuItem
+        'separator3
         '
-        Me.Sdf234ToolStripMenuItem.Enabled = False
-        Me.Sdf234ToolStripMenuItem.Name = "Sdf234ToolStripMenuItem"
-        Me.Sdf234ToolStripMenuItem.Size = New System.Drawing.Size(166, 22)
-        Me.Sdf234ToolStripMenuItem.Text = " ------"
+        Me.separator3.Enabled = False
+        Me.separator3.Name = "separator3"
+        Me.separator3.Size = New System.Drawing.Size(166, 22)
+        Me.separator3.Text = " ------"
         '
         'HowtosetlanToolStripMenuItem
         '

@@ -42,7 +42,7 @@ Partial Class Form1
     Friend WithEvents CheckBox2 As System.Windows.Forms.CheckBox
     Friend WithEvents CheckBox3 As System.Windows.Forms.CheckBox
     Friend WithEvents HowtosetlanToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Sdf234ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents separator3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Timer8 As System.Windows.Forms.Timer
     Friend WithEvents SetnicknameToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Button7 As System.Windows.Forms.Button

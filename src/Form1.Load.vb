@@ -333,8 +333,8 @@ Partial Public Class Form1
         b62.Top = b32.Top
         b62.Left = b32.Left
 
-        sfdfgsfdh.Enabled = False
-        fdgasfd.Enabled = False
+        homepage.Enabled = False
+        rules.Enabled = False
 
         If InStr(mypcname, ",") > 0 Then
             mypcname = Split(mypcname, ",")(0)

@@ -41,18 +41,18 @@ Partial Public Class Form1
     ''' WithEvents lets handlers bind through Handles clauses. Assigning a new control to one of
     ''' these fields unhooks the old control's handlers and hooks the new one.
     ''' </summary>
-    Public WithEvents sfdfgsfdh As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents fdgasfd As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents sdf2 As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents sfgsds As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents homepage As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents rules As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents quit As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents mainmenu As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents readme As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents forsoft As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents fordesign As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents hgjdhfs As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents separator1 As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents adminlogin As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents sfsdfsdfsf As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents separator2 As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents updatesoft As System.Windows.Forms.ToolStripMenuItem
-    Public WithEvents help23 As System.Windows.Forms.ToolStripMenuItem
+    Public WithEvents help As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents MainMenu1 As System.Windows.Forms.MenuStrip
     Public WithEvents Timer2 As System.Windows.Forms.Timer
     Public WithEvents Command1 As System.Windows.Forms.Button

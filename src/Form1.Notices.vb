@@ -75,7 +75,7 @@ Partial Public Class Form1
 		End If
 	End Sub
 
-	Public Sub dfgdszfd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Public Sub mvlist_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 		WebBrowser1.Visible = True
 		Dim mv As String
 
@@ -95,7 +95,7 @@ Partial Public Class Form1
 		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mvlist.asp?" & mv & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 	End Sub
 
-	Public Sub dgsfdfsdcx_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Public Sub mymv_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 		WebBrowser1.Visible = True
 		WebBrowser1.BringToFront()
 		Dim mv As String
@@ -115,7 +115,7 @@ Partial Public Class Form1
 		WebBrowser1.Navigate(New System.Uri(softweb & "rbr/mymv.asp?rid=" & raceid & mv & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
 	End Sub
 
-	Public Sub dsgsasdf_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
+	Public Sub prizes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
 		Dim alllist3 As String() = Split(alllow, "||")
 		Dim txt3 As String = alllist3(2)
 		ShowText1.ShowTextWord(txt3, "奖品设置")
@@ -124,7 +124,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' Timer8 is stopped before the rules are shown, so it does not keep running behind them.
 	''' </summary>
-	Public Sub fdgasfd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fdgasfd.Click
+	Public Sub fdgasfd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rules.Click
 		If Timer8.Enabled = True Then
 			Timer8.Enabled = False
 		End If

@@ -818,7 +818,7 @@ Partial Public Class Form1
                 ' Changing the nickname clears the host flag before sfdfgsfdh_Click runs.
                 iamroomer = False
 
-                Call sfdfgsfdh_Click(sfdfgsfdh, New System.EventArgs)
+                Call sfdfgsfdh_Click(homepage, New System.EventArgs)
 
             Else
                 j = MsgBox("提示：英文名不能为空值，长度也不能超过16...", MsgBoxStyle.OkOnly, "提示 ...")

@@ -8,10 +8,10 @@ Partial Public Class Form1
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
         Command1.Visible = False
-        sfgsds.Enabled = True
-        sfdfgsfdh.Enabled = True
+        mainmenu.Enabled = True
+        homepage.Enabled = True
         RunmeToolStripMenuItem.Enabled = True
-        help23.Enabled = True
+        help.Enabled = True
     End Sub
 
     Private Sub inputuid_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles inputuid.Click

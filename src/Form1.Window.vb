@@ -78,7 +78,7 @@ Partial Public Class Form1
         w.run("iexplore.exe " & Me.softweb & "/rbr/readme.asp")
         w = Nothing
     End Sub
-    Public Sub sdf2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sdf2.Click
+    Public Sub sdf2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles quit.Click
         ' The whole settings file is read into one string, with each line ending in vbCrLf.
         ' Splitting on vbCrLf then stops a value at its own line end, even on the last line.
         Dim byjson = My.Application.Info.DirectoryPath & "\RBRnet.ini"
@@ -122,7 +122,7 @@ Partial Public Class Form1
         FileClose(mfile)
         End
     End Sub
-    Public Sub sfdfgsfdh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles sfdfgsfdh.Click
+    Public Sub sfdfgsfdh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles homepage.Click
         If Me.Timer8.Enabled Then Me.Timer8.Enabled = False
         Me.Button7.Visible = False
         Me.Label17.Visible = False

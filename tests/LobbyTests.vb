@@ -50,7 +50,7 @@ Public Class LobbyTests
         WaitFor(Function() Not f.Timer1.Enabled)
         Ui(Sub()
                Assert.False(f.Command1.Visible)
-               Assert.True(f.sfgsds.Enabled And f.sfdfgsfdh.Enabled And f.RunmeToolStripMenuItem.Enabled And f.help23.Enabled)
+               Assert.True(f.mainmenu.Enabled And f.homepage.Enabled And f.RunmeToolStripMenuItem.Enabled And f.help.Enabled)
            End Sub)
     End Sub
 
