@@ -1,7 +1,5 @@
 Option Strict Off
 Option Explicit On
-Imports VB = Microsoft.VisualBasic
-Imports VB6 = Microsoft.VisualBasic.Compatibility.VB6
 Partial Public Class Form1
 	Inherits System.Windows.Forms.Form
 	
@@ -36,14 +34,6 @@ Partial Public Class Form1
 
 
     Private Sub b11_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b11.MouseDown
-        ' This converts WinForms values to VB6-style codes. MouseButtons.Left (&H100000) becomes
-        ' 1, Right becomes 2 and Middle becomes 4. Keys.Shift (&H10000) gives 1, Control gives 2
-        ' and Alt gives 4 in the next line.
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        ' At 96 DPI one pixel is 15 twips, so eventArgs.X = 10 becomes 150.
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b11.Visible = True
     End Sub
 
@@ -53,10 +43,6 @@ Partial Public Class Form1
     ''' click.
     ''' </summary>
     Private Sub b11_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b11.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         ' b11 must be hidden before the others are restored. If it were restored in the same pass,
         ' a move would leave every button visible.
         b11.Visible = False
@@ -195,10 +181,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub b21_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b21.MouseDown
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b21.Visible = True
     End Sub
 
@@ -207,10 +189,6 @@ Partial Public Class Form1
     ''' it is when the cursor moves from b11 to b21.
     ''' </summary>
     Private Sub b21_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b21.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b21.Visible = False
         If b31.Visible = False Then
             b31.Visible = True
@@ -330,10 +308,6 @@ Partial Public Class Form1
     End Sub
 
     Private Sub b31_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b31.MouseDown
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b31.Visible = True
     End Sub
 
@@ -342,10 +316,6 @@ Partial Public Class Form1
     ''' b11 or b51.
     ''' </summary>
     Private Sub b31_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b31.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b31.Visible = False
         If b21.Visible = False Then
             b21.Visible = True
@@ -472,18 +442,10 @@ Partial Public Class Form1
     End Sub
 
     Private Sub b41_MouseDown(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b41.MouseDown
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b41.Visible = True
     End Sub
 
     Private Sub b41_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles b41.MouseMove
-        Dim Button As Short = eventArgs.Button \ &H100000
-        Dim Shift As Short = System.Windows.Forms.Control.ModifierKeys \ &H10000
-        Dim X As Single = VB6.PixelsToTwipsX(eventArgs.X)
-        Dim Y As Single = VB6.PixelsToTwipsY(eventArgs.Y)
         b41.Visible = False
         If b21.Visible = False Then
             b21.Visible = True
