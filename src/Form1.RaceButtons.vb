@@ -248,7 +248,7 @@ Partial Public Class Form1
 		' With no game path, the path picker runs and the handler returns without opening the
 		' list. The user has to click again once GPATH is set.
 		If GPATH = "" Then
-			MsgBox("请设置RBR游戏路径，在稍后出现的对话框里找到【RBR游戏主文件夹】点打开即可保存游戏路径...", 0, "路径错误 ...")
+			MsgBox("请设置RBR游戏路径，在稍后出现的对话框里找到【RBR游戏主文件夹】点打开即可保存游戏路径...", MsgBoxStyle.OkOnly, "路径错误 ...")
 			FindgamewhereToolStripMenuItem_Click(FindgamewhereToolStripMenuItem, New System.EventArgs())
 			Exit Sub
 		End If

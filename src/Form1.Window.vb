@@ -48,7 +48,6 @@ Partial Public Class Form1
         ShowText1.ShowTextWord("DK LOBBY v" & SoftVer1 & " 大厅部分版权全部属于 tortatec 个人所有，任何单位或者个人将本软件用于商业用途必须经版权所有人允许，否则追究法律责任。", "关于软件")
     End Sub
     Private Sub Image1_MouseMove(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.MouseEventArgs) Handles Image1.MouseMove
-
         ' Hovering over Image1 shows the b-buttons again. Each one is set only when hidden, so a
         ' repeated MouseMove changes nothing.
         If b21.Visible = False Then b21.Visible = True

@@ -19,12 +19,12 @@ Public Class Form3
         ssecnum += Form1.smin * 60
         ssecnum += Form1.ssec
         If RadioButton1.Checked Then
-            CmdExcute("Shutdown -s -t " & ssecnum)
+            CmdExecute("Shutdown -s -t " & ssecnum)
         ElseIf RadioButton2.Checked Then
-            CmdExcute("Shutdown -r -t " & ssecnum)
+            CmdExecute("Shutdown -r -t " & ssecnum)
         ElseIf RadioButton3.Checked Then
             ' Aborts a pending shutdown or restart.
-            CmdExcute("shutdown -a")
+            CmdExecute("shutdown -a")
         End If
         Me.Close()
     End Sub

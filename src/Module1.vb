@@ -8,7 +8,7 @@ Module Module1
             .Open("Get", URL, False)
             ' A zero date makes the request bypass a cached copy.
             .setRequestHeader("If-Modified-Since", "0")
-            .SEnd()
+            .Send()
             GetBody = .ResponseBody
         End With
         GetBody = BytesToBstr(GetBody, Coding)
@@ -20,7 +20,7 @@ Module Module1
     End Function
     Function BytesToBstr(ByVal strBody, ByVal CodeBase)
         Dim objstream
-        objstream = CreateObject("Adodb.Stream")
+        objstream = CreateObject("ADODB.Stream")
         With objstream
             ' Write the raw bytes in binary mode, then rewind before switching to text, so
             ' ReadText decodes them with CodeBase.
@@ -36,7 +36,7 @@ Module Module1
         End With
         objstream = Nothing
     End Function
-    Function CmdExcute(ByVal ExcuteCommand As String) As String
+    Function CmdExecute(ByVal ExecuteCommand As String) As String
         Dim MyProcess As New Process
         MyProcess.StartInfo.FileName = "cmd"
         MyProcess.StartInfo.UseShellExecute = False
@@ -46,15 +46,15 @@ Module Module1
         MyProcess.StartInfo.CreateNoWindow = True
         Try
             MyProcess.Start()
-            MyProcess.StandardInput.WriteLine(ExcuteCommand)
+            MyProcess.StandardInput.WriteLine(ExecuteCommand)
             ' Exit ends cmd; without it ReadToEnd would keep waiting.
             MyProcess.StandardInput.WriteLine("exit")
             ' Only the error output is returned.
-            CmdExcute = MyProcess.StandardError.ReadToEnd()
+            CmdExecute = MyProcess.StandardError.ReadToEnd()
             MyProcess.WaitForExit()
             MyProcess.Close()
         Catch e As Exception
-            CmdExcute = e.Message
+            CmdExecute = e.Message
         End Try
         MyProcess.Dispose()
     End Function

@@ -10,25 +10,25 @@ Friend Class ShowText1
     ''' Converts break markers in the rules text and shows it modally. An empty text opens nothing.
     ''' The text is ByRef, so the caller's string gets the converted form.
     ''' </summary>
-    Public Function ShowTextWord(ByRef TextWrod1 As String, ByRef TextWord2 As String) As Boolean
+    Public Function ShowTextWord(ByRef TextWord1 As String, ByRef TextWord2 As String) As Boolean
         If TextWord2 = "" Then
             Me.Text = "我的规则 - 上下箭头键翻页，ESC/DEL/退格键关闭窗口"
         Else
             Me.Text = TextWord2 & " - 上下箭头键翻页，ESC/DEL/退格键关闭窗口"
         End If
-        If TextWrod1 <> "" Then
+        If TextWord1 <> "" Then
             ' "bb" keeps the box's current text but still opens the dialog.
-            If Not TextWrod1 = "bb" Then
+            If Not TextWord1 = "bb" Then
                 ' RBR and rbr are parked as RDR so the BR rule below cannot split them. Both come
                 ' back as RBR, as does any RDR already in the text.
-                TextWrod1 = Replace(TextWrod1, "RBR", "RDR") 'RDR 先做占位符，不然会查成替换后的
-                TextWrod1 = Replace(TextWrod1, "rbr", "RDR") '因为刚换的进替换条件的
+                TextWord1 = Replace(TextWord1, "RBR", "RDR") 'RDR 先做占位符，不然会查成替换后的
+                TextWord1 = Replace(TextWord1, "rbr", "RDR") '因为刚换的进替换条件的
                 ' <BR> must go before BR, or its angle brackets would stay around the new line.
-                TextWrod1 = Replace(TextWrod1, "<BR>", vbCrLf) '更要快SZ方括号
-                TextWrod1 = Replace(TextWrod1, "BR", vbCrLf) '要快SZ方括号
-                TextWrod1 = Replace(TextWrod1, "<br>", vbCrLf) '更要快SZ方括号
-                TextWrod1 = Replace(TextWrod1, "RDR", "RBR") '再将占位符换掉   
-                Text1.Text = TextWrod1
+                TextWord1 = Replace(TextWord1, "<BR>", vbCrLf) '更要快SZ方括号
+                TextWord1 = Replace(TextWord1, "BR", vbCrLf) '要快SZ方括号
+                TextWord1 = Replace(TextWord1, "<br>", vbCrLf) '更要快SZ方括号
+                TextWord1 = Replace(TextWord1, "RDR", "RBR") '再将占位符换掉   
+                Text1.Text = TextWord1
             End If
             Me.ShowDialog()
             Exit Function '结束直接不运行下面的，否则会清掉前面改的。0.70
