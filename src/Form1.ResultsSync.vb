@@ -192,7 +192,7 @@ Partial Public Class Form1
                                 upracedate.Label1.Text = Me.Text
                                 testdate = testdate & vbCrLf & Me.Text
 
-                                hhb = GetBody(softweb & "rbr/uprace.asp?nickname1=" & Uri.EscapeDataString(CStr(nickname)) & "&rbrpass1=" & Uri.EscapeDataString(CStr(rbrpass)) & "&mypcname=" & Uri.EscapeDataString(CStr(mypcname)) & tempuload & "&abc=" & Now(), "GB2312")
+                                hhb = GetBody(softweb & "rbr/uprace.asp?nickname1=" & Uri.EscapeDataString(nickname) & "&rbrpass1=" & Uri.EscapeDataString(rbrpass) & "&mypcname=" & Uri.EscapeDataString(mypcname) & tempuload & "&abc=" & Now(), "GB2312")
                                 ''看看返回结果是ok么
                                 If InStr(hhb, "ok") > 0 Then
                                     Me.Text = "同步成绩数据:" & i & ".htm=>成功上传第" & j + 1 & "个赛道数据..  -" & Now()

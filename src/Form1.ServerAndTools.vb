@@ -345,11 +345,6 @@ Partial Public Class Form1
             Next
 
             If a = False Then
-
-                If Vol > 0 Then
-
-                End If
-
                 Dim p As String = LCase(GPATH)
                 If InStr(p, "richardburnsrally.exe") > 0 Then
                     p = Replace(p, "richardburnsrally.exe", "", , , CompareMethod.Binary) + "CamHack.exe"

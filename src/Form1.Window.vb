@@ -25,22 +25,22 @@ Partial Public Class Form1
         If Me.WindowState <> System.Windows.Forms.FormWindowState.Minimized Then
             ' Sizes are worked out in twips and converted back to pixels, so the margins stay tied
             ' to the twip values.
-            Me.Command1.Width = CInt(VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 120))
-            Me.Command1.Height = CInt(VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 600))
-            Me.Image1.Width = CInt(VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 100))
-            Me.Image1.Height = CInt(VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 860))
+            Me.Command1.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 120)
+            Me.Command1.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 600)
+            Me.Image1.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 100)
+            Me.Image1.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 860)
             ' The form's minimum size is 15320 by 10950 twips. Smaller sizes are raised back to
             ' it, which fires Resize again.
-            If VB6.PixelsToTwipsX(Me.Width) < 15320 Then Me.Width = CInt(VB6.TwipsToPixelsX(15320))
-            If VB6.PixelsToTwipsY(Me.Height) < 10950 Then Me.Height = CInt(VB6.TwipsToPixelsY(10950))
+            If VB6.PixelsToTwipsX(Me.Width) < 15320 Then Me.Width = VB6.TwipsToPixelsX(15320)
+            If VB6.PixelsToTwipsY(Me.Height) < 10950 Then Me.Height = VB6.TwipsToPixelsY(10950)
             ' A browser top of 2765 twips marks the layout where the browser stretches with the
             ' form. Otherwise it keeps a fixed 12625 by 7775 twip size.
             If Me.WebBrowser1.Top = CInt(VB6.TwipsToPixelsY(2765)) Then
-                Me.WebBrowser1.Width = CInt(VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 2725))
-                Me.WebBrowser1.Height = CInt(VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 3225))
+                Me.WebBrowser1.Width = VB6.TwipsToPixelsX(VB6.PixelsToTwipsX(Me.Width) - 2725)
+                Me.WebBrowser1.Height = VB6.TwipsToPixelsY(VB6.PixelsToTwipsY(Me.Height) - 3225)
             Else
-                Me.WebBrowser1.Width = CInt(VB6.TwipsToPixelsX(12625))
-                Me.WebBrowser1.Height = CInt(VB6.TwipsToPixelsY(7775))
+                Me.WebBrowser1.Width = VB6.TwipsToPixelsX(12625)
+                Me.WebBrowser1.Height = VB6.TwipsToPixelsY(7775)
             End If
         End If
     End Sub
