@@ -4,14 +4,8 @@ Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
 #Region "Public Declarations"
-    ''' <summary>
-    ''' WebBrowser1 hosts a COM control, so the UI thread must be single-threaded apartment; without
-    ''' this attribute creating it throws.
-    ''' </summary>
     <System.STAThread()> _
     Shared Sub Main()
-        ' Form1 here is the form's default instance. The message loop runs until that window
-        ' closes, and then Main returns.
         Application.Run(Form1)
     End Sub
 #End Region
@@ -24,23 +18,14 @@ Partial Public Class Form1
     'Form 覆寫 Dispose 以清除元件清單。
     <System.Diagnostics.DebuggerNonUserCode()> _
     Protected Overrides Sub Dispose(ByVal Disposing As Boolean)
-        ' Disposing is False when called from the finalizer. Managed components must be released
-        ' only on the True path.
         If Disposing Then
-            ' components stays Nothing when the designer created no component that needs it, so it
-            ' is checked before use.
             If Not (components Is Nothing) Then
                 components.Dispose()
             End If
         End If
-        ' The base call must run on both paths, because it releases the window handle.
         MyBase.Dispose(Disposing)
     End Sub
 
-    ''' <summary>
-    ''' WithEvents lets handlers bind through Handles clauses. Assigning a new control to one of
-    ''' these fields unhooks the old control's handlers and hooks the new one.
-    ''' </summary>
     Public WithEvents homepage As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents rules As System.Windows.Forms.ToolStripMenuItem
     Public WithEvents quit As System.Windows.Forms.ToolStripMenuItem

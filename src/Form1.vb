@@ -5,10 +5,6 @@ Partial Public Class Form1
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' ToolTip1 is Public while the other controls are Friend, so it is the only one reachable from
-    ''' outside this assembly.
-    ''' </summary>
     Public ToolTip1 As System.Windows.Forms.ToolTip
     Friend WithEvents Label9 As Microsoft.VisualBasic.Compatibility.VB6.LabelArray
     Friend WithEvents inputuid As System.Windows.Forms.ToolStripMenuItem
@@ -28,9 +24,6 @@ Partial Public Class Form1
     Friend WithEvents Label13 As System.Windows.Forms.Label
     Friend WithEvents Label16 As System.Windows.Forms.Label
     Friend WithEvents Button1 As System.Windows.Forms.Button
-    ''' <summary>
-    ''' SelectedIndex is -1 when nothing is chosen. Indexing Items with it at that point throws.
-    ''' </summary>
     Friend WithEvents ComboBox1 As System.Windows.Forms.ComboBox
     Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
     Friend WithEvents Label18 As System.Windows.Forms.Label
@@ -54,10 +47,6 @@ Partial Public Class Form1
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
-    ''' <summary>
-    ''' Setting Value outside the Minimum to Maximum range throws ArgumentOutOfRangeException, so
-    ''' clamp the value before assigning it.
-    ''' </summary>
     Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
     Friend WithEvents PictureBox7 As System.Windows.Forms.PictureBox
     Friend WithEvents Label23 As System.Windows.Forms.Label
@@ -67,10 +56,6 @@ Partial Public Class Form1
     Friend WithEvents Button4 As System.Windows.Forms.Button
     Friend WithEvents OpenFileDialog1 As System.Windows.Forms.OpenFileDialog
     Friend WithEvents FindgamewhereToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    ''' <summary>
-    ''' Declaring a Process WithEvents does not on its own deliver the Exited event. Exited only
-    ''' fires when EnableRaisingEvents is True on the process.
-    ''' </summary>
     Friend WithEvents Process1 As System.Diagnostics.Process
     Friend WithEvents s101 As System.Windows.Forms.CheckBox
     Friend WithEvents s106 As System.Windows.Forms.CheckBox
@@ -134,16 +119,8 @@ Partial Public Class Form1
     Friend WithEvents Button8 As System.Windows.Forms.Button
     Friend WithEvents s719 As System.Windows.Forms.CheckBox
     Friend WithEvents s718 As System.Windows.Forms.CheckBox
-    ''' <summary>
-    ''' sall is outside every sGnn range, so a loop over the numbered boxes never touches it.
-    ''' </summary>
     Friend WithEvents sall As System.Windows.Forms.CheckBox
     Friend WithEvents WebBrowser3 As System.Windows.Forms.WebBrowser
-    ''' <summary>
-    ''' RadioButtons only exclude each other inside the same parent container. The w set (w0 to w2)
-    ''' and the d set (d0 to d3) must therefore sit in separate containers, or picking one would
-    ''' clear the other.
-    ''' </summary>
     Friend WithEvents w0 As System.Windows.Forms.RadioButton
     Friend WithEvents d0 As System.Windows.Forms.RadioButton
     Friend WithEvents w2 As System.Windows.Forms.RadioButton
@@ -163,10 +140,6 @@ Partial Public Class Form1
     Friend WithEvents UpracedateToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents uprace As System.Windows.Forms.Timer
 
-    ''' <summary>
-    ''' The array is declared without bounds, so it stays Nothing until a ReDim runs. Indexing it
-    ''' before then throws NullReferenceException.
-    ''' </summary>
     Public racehtm() As Integer
     Public testdate As String ''检查是否为最新版用的
     Public adminlist As String
@@ -203,17 +176,9 @@ Partial Public Class Form1
     Public smin As Integer
     Public ssec As Integer
 
-    ''' <summary>
-    ''' These are declared As Object, so they are late-bound and start as Nothing. When read as a
-    ''' Boolean, Nothing converts to False, so each flag reads as off until something is assigned.
-    ''' </summary>
     Public rbrnetisrun As Object
     Public rbrisrun As Object
 
-    ''' <summary>
-    ''' These follow the same Object typing as rbrnetisrun and rbrisrun: each is Nothing until set
-    ''' and reads as False if tested as a Boolean.
-    ''' </summary>
     Public iamroomer As Object
     Public iamser As Object
     Public serverhtml As String
@@ -246,18 +211,7 @@ Partial Public Class Form1
     Public j7pass As String
     Public j8pass As String
 
-    ''' <summary>
-    ''' Every argument, including the two window handles, is declared as a 32-bit Integer, so a
-    ''' handle is passed through its Integer value. SetWindowPos returns zero on failure and nonzero
-    ''' on success.
-    ''' </summary>
     Private Declare Function SetWindowPos Lib "user32" (ByVal hwnd As Integer, ByVal hWndInsertAfter As Integer, ByVal X As Integer, ByVal Y As Integer, ByVal cx As Integer, ByVal cy As Integer, ByVal wFlags As Integer) As Integer
-    ''' <summary>
-    ''' ShellExecuteA is the ANSI entry point, and this Declare has no Unicode or Auto modifier, so
-    ''' every string argument is marshalled as ANSI text. Characters outside the system code page do
-    ''' not survive the call. A return value of 32 or less means the launch failed; anything above
-    ''' 32 means success.
-    ''' </summary>
     Private Declare Function ShellExecute Lib "shell32.dll" Alias "ShellExecuteA" (ByVal hwnd As Integer, <MarshalAs(UnmanagedType.LPStr)> ByVal lpOperation As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpFile As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpParameters As String, <MarshalAs(UnmanagedType.LPStr)> ByVal lpDirectory As String, ByVal nShowCmd As Integer) As Integer
 
 End Class
