@@ -320,8 +320,6 @@ Partial Public Class Form1
                 ElseIf InStr(rbrver, "2.2") > 0 And iamroomer = True Then
                     outmsg = "[MAIN]" & vbCrLf & "PNUM=" & ListBox1.Text & vbCrLf & "GNAME=RBRnet 2.2 Server" & vbCrLf & "NAME=" & nickname & vbCrLf & "PORT=" & pcport & vbCrLf & "CGNAME=RBRnet 2.2 Server" & vbCrLf & "CNAME=" & nickname & vbCrLf & "CHOST=localhost" & vbCrLf & "CPORT=" & pcport & vbCrLf & "GPATH=" & GPATH & vbCrLf & "PUBLIC=0" & vbCrLf & "JQ=1" & vbCrLf & "SBOX=1" & vbCrLf & "SPLIT=1" & vbCrLf & "CTIME=10" & vbCrLf & "DGHOST=1" & vbCrLf & "NAMEH=1" & vbCrLf & "NAMEO=8" & vbCrLf & "GHOSTS=0" & vbCrLf & "CHEAT=0" & vbCrLf & "INTERVAL=150" & vbCrLf & "COMPRESS=0" & vbCrLf & "CLOCK=1" & vbCrLf & "VOTE=1" & vbCrLf & "SAUTO=1" & vbCrLf & "SRATE=25" & vbCrLf & "HOST=localhost" & vbCrLf & "[GAME]" & vbCrLf & "GMODEL=6" & vbCrLf & "COUNTRY=0" & vbCrLf & "STAGE=0" & vbCrLf & "WEATHER=0" & vbCrLf & "CAR=" & CCAR & vbCrLf & "TRANS=" & CTRANS & vbCrLf & "TYRE=0" & vbCrLf & "DAMAGE=0" & vbCrLf & "IPRO=1" & vbCrLf & "ITAG=1" & vbCrLf & "PROID=0" & vbCrLf & "STAGEID=51" & vbCrLf & "PENALTY=0" & vbCrLf & "SETUP=1" & vbCrLf & "[QUICKMSG]" & vbCrLf & "MSG1=Good Race!" & vbCrLf & "MSG2=Bad Race!" & vbCrLf & "MSG3=Nice Pass!" & vbCrLf & "MSG4=:-)" & vbCrLf & "MSG5=:-(" & vbCrLf & "MSG6=Good Fun!" & vbCrLf & "MSG7=Weeeee!" & vbCrLf & "MSG8=Eat my dust!" & vbCrLf & "MSG9=My car is damaged!"
                 End If
-                ' OpenMode.Output replaces any existing file. The file is closed before the
-                ' executable below is started.
                 FileOpen(FP, INI, OpenMode.Output)
                 PrintLine(FP, outmsg)
                 FileClose(FP)
@@ -365,8 +363,6 @@ Partial Public Class Form1
                         SendKeys.SendWait("{tab}{tab}{tab}{tab}{tab} ")
                     End If
                 End If
-                ' Close frees this Process object's handle and leaves the launched program
-                ' running.
                 rbrserver.Close()
                 ProgressBar1.Value = 100
                 ProgressBar1.Visible = False

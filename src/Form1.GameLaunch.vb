@@ -69,7 +69,6 @@ Partial Public Class Form1
                 SendKeys.SendWait("{tab}{tab}{tab}{tab}{tab} ")
             End If
         End If
-        ' Close only frees this handle; the add-on keeps running.
         p.Close()
     End Sub
 

@@ -272,7 +272,6 @@ Partial Public Class Form1
 
         Dim rbrmypath, rbrtext As String
         rbrmypath = My.Application.Info.DirectoryPath & "\RBRnet.ini"
-        ' FreeFile returns a file number not in use, for the FileOpen below.
         Dim mynnum As Integer = FreeFile()
 
         ' "3." is tested first and "2.2" second, so a version string containing both (for example
@@ -284,7 +283,6 @@ Partial Public Class Form1
             rbrtext = "[MAIN]" & vbCrLf & "PNUM=12" & vbCrLf & "GNAME=RBRnet 2.2 Server" & vbCrLf & "NAME=" & IniValue(nickname) & vbCrLf & "HOST=localhost" & vbCrLf & "PORT=" & IniValue(pcport) & vbCrLf & "CNAME=" & IniValue(nickname) & vbCrLf & "CHOST=" & IniValue(roomip) & vbCrLf & "CPORT=" & IniValue(pcport) & vbCrLf & "GPATH=" & IniValue(GPATH) & vbCrLf & "PUBLIC=0" & vbCrLf & "JQ=1" & vbCrLf & "SBOX=1" & vbCrLf & "SPLIT=1" & vbCrLf & "CTIME=10" & vbCrLf & "DGHOST=0" & vbCrLf & "NAMEH=1" & vbCrLf & "NAMEO=8" & vbCrLf & "[GAME]" & vbCrLf & "GMODEL=6" & vbCrLf & "ITAG=1" & vbCrLf & "IPRO=1" & vbCrLf & "PROID=0" & vbCrLf & "CCAR=" & IniValue(CCAR) & vbCrLf & "CTRANS=" & IniValue(CTRANS) & vbCrLf & "CTYRE=0" & vbCrLf & "[QUICKMSG]" & vbCrLf & "MSG1=Good Race!" & vbCrLf & "MSG2=Bad Race!" & vbCrLf & "MSG3=Nice Pass!" & vbCrLf & vbCrLf & "MSG4=:-)" & vbCrLf & "MSG5=:-(" & vbCrLf & "MSG6=Good Fun!" & vbCrLf & vbCrLf & "MSG7=Weeeee!" & vbCrLf & vbCrLf & "MSG8=Eat my dust!" & vbCrLf & "MSG9=My car is damaged!"
         End If
 
-        ' OpenMode.Output replaces any existing RBRnet.ini.
         FileOpen(mynnum, rbrmypath, OpenMode.Output)
         PrintLine(mynnum, rbrtext) '写入文本
         FileClose(mynnum)
@@ -317,7 +315,6 @@ Partial Public Class Form1
         End If
         ProgressBar1.Value = 97
 
-        ' Close only releases this handle and leaves the game running.
         mypro.Close()
         ProgressBar1.Value = 100
         Button2.Enabled = False

@@ -297,8 +297,6 @@ Partial Public Class Form1
         TextBox5.Visible = False
         Button7.Visible = False
         b21.Visible = True
-        ' The variable is declared As Object, so with Option Strict Off the value is passed to
-        ' ShellExecute by late binding.
         Dim httpurl As Object
         httpurl = "http://www.rally-club.example/rbr/gobbs.asp?comeform=soft"
         ' With the "open" verb, the shell hands the URL to the default browser. The last argument,

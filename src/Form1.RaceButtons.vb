@@ -527,9 +527,6 @@ Partial Public Class Form1
 		Button7.Visible = False
 		' b61 is made visible before the branch, so it is restored whichever view follows.
 		b61.Visible = True
-		' And binds tighter than Or, so this reads roomid <> "" And (WebBrowser2 hidden Or
-		' WebBrowser1 visible). With an empty roomid the page branch always runs. Neither operator
-		' short-circuits, so all four comparisons are evaluated.
 		If roomid <> "" And WebBrowser2.Visible = False Or roomid <> "" And WebBrowser1.Visible = True Then
 			If Timer7.Enabled = False Then
 				Timer7.Enabled = True

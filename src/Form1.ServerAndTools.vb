@@ -13,8 +13,6 @@ Partial Public Class Form1
         Dim s As String = My.Application.Info.DirectoryPath & "\RBRnet.ini"
         Dim ss As String
         Dim StreamWrite As Integer
-        ' FreeFile returns a file number not in use at this moment. It must be used with
-        ' FileOpen/FileClose before another FreeFile call could hand out the same number.
         StreamWrite = FreeFile()
 
 
@@ -67,8 +65,6 @@ Partial Public Class Form1
 
 
         Dim ahk As Process
-        ' OpenMode.Output replaces any existing RBRnet.ini. The file is closed before the client
-        ' starts, so it is complete on disk at launch.
         FileOpen(StreamWrite, s, OpenMode.Output)
         PrintLine(StreamWrite, ss)
         FileClose(StreamWrite)

@@ -3,7 +3,7 @@ Partial Public Class Form1
 
     ''' <summary>
     ''' The end of the start: Form1_Load switches Timer1 on, and its one tick takes the Command1
-    ''' cover away and enables the menus the program's jobs sit under.
+    ''' cover away and enables the menus.
     ''' </summary>
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Timer1.Enabled = False
