@@ -56,17 +56,17 @@ Partial Class Form1
         Me.RichardBurnsRallyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.RestartToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.volToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem2 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem4 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem
-        Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol0ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol10ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol20ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol30ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol40ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol50ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol60ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol70ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol80ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol90ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
+        Me.vol100ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.BudinToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CmodToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
         Me.CamhackToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem
@@ -924,78 +924,78 @@ Partial Class Form1
         '
         'volToolStripMenuItem
         '
-        Me.volToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem1, Me.ToolStripMenuItem2, Me.ToolStripMenuItem3, Me.ToolStripMenuItem4, Me.ToolStripMenuItem5, Me.ToolStripMenuItem6, Me.ToolStripMenuItem7, Me.ToolStripMenuItem8, Me.ToolStripMenuItem9, Me.ToolStripMenuItem10, Me.ToolStripMenuItem11})
+        Me.volToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.vol0ToolStripMenuItem, Me.vol10ToolStripMenuItem, Me.vol20ToolStripMenuItem, Me.vol30ToolStripMenuItem, Me.vol40ToolStripMenuItem, Me.vol50ToolStripMenuItem, Me.vol60ToolStripMenuItem, Me.vol70ToolStripMenuItem, Me.vol80ToolStripMenuItem, Me.vol90ToolStripMenuItem, Me.vol100ToolStripMenuItem})
         Me.volToolStripMenuItem.Enabled = False
         Me.volToolStripMenuItem.Name = "volToolStripMenuItem"
         Me.volToolStripMenuItem.Size = New System.Drawing.Size(41, 20)
         Me.volToolStripMenuItem.Text = "音量"
         Me.volToolStripMenuItem.Visible = False
         '
-        'ToolStripMenuItem1
+        'vol0ToolStripMenuItem
         '
-        Me.ToolStripMenuItem1.Name = "ToolStripMenuItem1"
-        Me.ToolStripMenuItem1.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem1.Text = "静音"
+        Me.vol0ToolStripMenuItem.Name = "vol0ToolStripMenuItem"
+        Me.vol0ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol0ToolStripMenuItem.Text = "静音"
         '
-        'ToolStripMenuItem2
+        'vol10ToolStripMenuItem
         '
-        Me.ToolStripMenuItem2.Name = "ToolStripMenuItem2"
-        Me.ToolStripMenuItem2.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem2.Text = "10%"
+        Me.vol10ToolStripMenuItem.Name = "vol10ToolStripMenuItem"
+        Me.vol10ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol10ToolStripMenuItem.Text = "10%"
         '
-        'ToolStripMenuItem3
+        'vol20ToolStripMenuItem
         '
-        Me.ToolStripMenuItem3.Name = "ToolStripMenuItem3"
-        Me.ToolStripMenuItem3.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem3.Text = "20%"
+        Me.vol20ToolStripMenuItem.Name = "vol20ToolStripMenuItem"
+        Me.vol20ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol20ToolStripMenuItem.Text = "20%"
         '
-        'ToolStripMenuItem4
+        'vol30ToolStripMenuItem
         '
-        Me.ToolStripMenuItem4.Name = "ToolStripMenuItem4"
-        Me.ToolStripMenuItem4.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem4.Text = "30%"
+        Me.vol30ToolStripMenuItem.Name = "vol30ToolStripMenuItem"
+        Me.vol30ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol30ToolStripMenuItem.Text = "30%"
         '
-        'ToolStripMenuItem5
+        'vol40ToolStripMenuItem
         '
-        Me.ToolStripMenuItem5.Name = "ToolStripMenuItem5"
-        Me.ToolStripMenuItem5.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem5.Text = "40%"
+        Me.vol40ToolStripMenuItem.Name = "vol40ToolStripMenuItem"
+        Me.vol40ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol40ToolStripMenuItem.Text = "40%"
         '
-        'ToolStripMenuItem6
+        'vol50ToolStripMenuItem
         '
-        Me.ToolStripMenuItem6.Name = "ToolStripMenuItem6"
-        Me.ToolStripMenuItem6.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem6.Text = "50%"
+        Me.vol50ToolStripMenuItem.Name = "vol50ToolStripMenuItem"
+        Me.vol50ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol50ToolStripMenuItem.Text = "50%"
         '
-        'ToolStripMenuItem7
+        'vol60ToolStripMenuItem
         '
-        Me.ToolStripMenuItem7.Name = "ToolStripMenuItem7"
-        Me.ToolStripMenuItem7.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem7.Text = "60%"
+        Me.vol60ToolStripMenuItem.Name = "vol60ToolStripMenuItem"
+        Me.vol60ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol60ToolStripMenuItem.Text = "60%"
         '
-        'ToolStripMenuItem8
+        'vol70ToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem8.Text = "70%"
+        Me.vol70ToolStripMenuItem.Name = "vol70ToolStripMenuItem"
+        Me.vol70ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol70ToolStripMenuItem.Text = "70%"
         '
-        'ToolStripMenuItem9
+        'vol80ToolStripMenuItem
         '
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem9.Text = "80%"
+        Me.vol80ToolStripMenuItem.Name = "vol80ToolStripMenuItem"
+        Me.vol80ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol80ToolStripMenuItem.Text = "80%"
         '
-        'ToolStripMenuItem10
+        'vol90ToolStripMenuItem
         '
-        Me.ToolStripMenuItem10.Name = "ToolStripMenuItem10"
-        Me.ToolStripMenuItem10.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem10.Text = "90%"
+        Me.vol90ToolStripMenuItem.Name = "vol90ToolStripMenuItem"
+        Me.vol90ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol90ToolStripMenuItem.Text = "90%"
         '
-        'ToolStripMenuItem11
+        'vol100ToolStripMenuItem
         '
-        Me.ToolStripMenuItem11.Name = "ToolStripMenuItem11"
-        Me.ToolStripMenuItem11.Size = New System.Drawing.Size(94, 22)
-        Me.ToolStripMenuItem11.Text = "100%"
+        Me.vol100ToolStripMenuItem.Name = "vol100ToolStripMenuItem"
+        Me.vol100ToolStripMenuItem.Size = New System.Drawing.Size(94, 22)
+        Me.vol100ToolStripMenuItem.Text = "100%"
         '
         'BudinToolStripMenuItem
         '

@@ -358,47 +358,47 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
+    Private Sub vol0ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol0ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem2.Click
+    Private Sub vol10ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol10ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem3.Click
+    Private Sub vol20ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol20ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem4.Click
+    Private Sub vol30ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol30ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem5.Click
+    Private Sub vol40ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol40ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem6.Click
+    Private Sub vol50ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol50ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem7.Click
+    Private Sub vol60ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol60ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem8.Click
+    Private Sub vol70ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol70ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem9.Click
+    Private Sub vol80ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol80ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem10_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem10.Click
+    Private Sub vol90ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol90ToolStripMenuItem.Click
 
     End Sub
 
-    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub vol100ToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles vol100ToolStripMenuItem.Click
 
     End Sub
 

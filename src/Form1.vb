@@ -33,17 +33,17 @@ Partial Public Class Form1
     Friend WithEvents Label21 As System.Windows.Forms.Label
     Friend WithEvents TextBox4 As System.Windows.Forms.TextBox
     Friend WithEvents volToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem4 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol0ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol10ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol20ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol30ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol40ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol50ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol60ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol70ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol80ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol90ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents vol100ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Label22 As System.Windows.Forms.Label
     Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
