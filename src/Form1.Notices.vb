@@ -123,7 +123,7 @@ Partial Public Class Form1
 	''' <summary>
 	''' Timer8 is stopped before the rules are shown, so it does not keep running behind them.
 	''' </summary>
-	Public Sub fdgasfd_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rules.Click
+	Public Sub rules_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles rules.Click
 		If Timer8.Enabled = True Then
 			Timer8.Enabled = False
 		End If

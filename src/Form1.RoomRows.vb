@@ -815,10 +815,10 @@ Partial Public Class Form1
                 End If
 
                 i = MsgBox("提示：您在游戏里用的英文名设置成功...", MsgBoxStyle.OkOnly, "提示 ...")
-                ' Changing the nickname clears the host flag before sfdfgsfdh_Click runs.
+                ' Changing the nickname clears the host flag before homepage_Click runs.
                 iamroomer = False
 
-                Call sfdfgsfdh_Click(homepage, New System.EventArgs)
+                Call homepage_Click(homepage, New System.EventArgs)
 
             Else
                 j = MsgBox("提示：英文名不能为空值，长度也不能超过16...", MsgBoxStyle.OkOnly, "提示 ...")

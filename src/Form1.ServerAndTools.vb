@@ -64,17 +64,17 @@ Partial Public Class Form1
 
 
 
-        Dim ahk As Process
+        Dim rbrnet22 As Process
         FileOpen(StreamWrite, s, OpenMode.Output)
         PrintLine(StreamWrite, ss)
         FileClose(StreamWrite)
-        ahk = Process.Start(My.Application.Info.DirectoryPath & "\RBRnet22.exe")
+        rbrnet22 = Process.Start(My.Application.Info.DirectoryPath & "\RBRnet22.exe")
         ' WaitForExit is used here as a delay: it returns after at most 2 s while the client keeps
         ' running, which gives its window time to appear before the keys are sent.
-        ahk.WaitForExit(2000)
-        Dim bb1
-        bb1 = False
-        If Not ahk.HasExited AndAlso ahk.Responding Then
+        rbrnet22.WaitForExit(2000)
+        Dim keyssent
+        keyssent = False
+        If Not rbrnet22.HasExited AndAlso rbrnet22.Responding Then
             If TextBox5.Text <> "" And CheckBox1.Checked Then
                 ' SendKeys types into whichever window has focus at this moment, so the client's
                 ' window must be in front. "+{tab}" is Shift+Tab and the space presses the focused
@@ -84,20 +84,20 @@ Partial Public Class Form1
             Else
                 SendKeys.SendWait("{tab}" & " {enter}")
             End If
-            bb1 = True
+            keyssent = True
         End If
         ' The value must lie between the bar's Minimum and Maximum, or the assignment throws.
         ProgressBar1.Value = 97
-        If bb1 = True Then
+        If keyssent = True Then
             ' The second round of keys is sent only when the first round was. Otherwise the focus
             ' may be somewhere other than the client.
-            ahk.WaitForExit(8000)
-            If Not ahk.HasExited AndAlso ahk.Responding Then
+            rbrnet22.WaitForExit(8000)
+            If Not rbrnet22.HasExited AndAlso rbrnet22.Responding Then
                 SendKeys.SendWait("{tab}" & " ")
             End If
         End If
         ' Close releases this Process handle. The client keeps running.
-        ahk.Close()
+        rbrnet22.Close()
 
         ' Disabled so the settings file is not rewritten and the client not started a second time
         ' from this form.

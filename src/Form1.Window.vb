@@ -73,19 +73,19 @@ Partial Public Class Form1
         w.run("iexplore.exe " & Me.softweb & "/rbr/readme.asp")
         w = Nothing
     End Sub
-    Public Sub sdf2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles quit.Click
+    Public Sub quit_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles quit.Click
         ' The whole settings file is read into one string, with each line ending in vbCrLf.
         ' Splitting on vbCrLf then stops a value at its own line end, even on the last line.
-        Dim byjson = My.Application.Info.DirectoryPath & "\RBRnet.ini"
-        Dim fbyjson = FreeFile()
-        FileOpen(fbyjson, byjson, OpenMode.Input)
+        Dim inipath = My.Application.Info.DirectoryPath & "\RBRnet.ini"
+        Dim inifile = FreeFile()
+        FileOpen(inifile, inipath, OpenMode.Input)
         Dim strline As String
-        Dim ssj As String
-        While Not (EOF(fbyjson))
-            ssj = LineInput(fbyjson)
-            strline += ssj + vbCrLf
+        Dim iniline As String
+        While Not (EOF(inifile))
+            iniline = LineInput(inifile)
+            strline += iniline + vbCrLf
         End While
-        FileClose(fbyjson)
+        FileClose(inifile)
         ' "CCAR=" is tested before "CAR=" because "CAR=" also matches inside "CCAR=". The value
         ' after the first match is taken.
         If InStr(strline, "CCAR=") > 0 Then
@@ -117,7 +117,7 @@ Partial Public Class Form1
         FileClose(mfile)
         End
     End Sub
-    Public Sub sfdfgsfdh_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles homepage.Click
+    Public Sub homepage_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles homepage.Click
         If Me.Timer8.Enabled Then Me.Timer8.Enabled = False
         Me.Button7.Visible = False
         Me.Label17.Visible = False
