@@ -1,6 +1,6 @@
 Imports 工程1
 
-''' <summary>The lobby's jobs, each driven through Form1's own handlers as the program joins them.</summary>
+''' <summary>The lobby's work, each part driven through Form1's own handlers as the program wires them.</summary>
 Public Class LobbyTests
     Implements IDisposable
 
