@@ -22,7 +22,7 @@ Partial Public Class Form1
     ''' The lobby's picture buttons: PictureBox1/4 the room list, PictureBox2/5 the room settings,
     ''' PictureBox3/6 the dedicated server's tracks. Button8_Click calls it with a plain EventArgs.
     ''' </summary>
-    Private Sub PictureBox5_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseDown, PictureBox2.MouseDown, PictureBox3.MouseDown, PictureBox4.MouseDown, PictureBox5.MouseDown, PictureBox6.MouseDown
+    Private Sub PictureButtons_MouseDown(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles PictureBox1.MouseDown, PictureBox2.MouseDown, PictureBox3.MouseDown, PictureBox4.MouseDown, PictureBox5.MouseDown, PictureBox6.MouseDown
         Dim settings() As Control = {Label13, Label14, Label15, Label16, Label17, Label18, Label19, Label20, Label21, Label22, TextBox1, TextBox2, TextBox3, TextBox4, TextBox5, CheckBox1, CheckBox2, CheckBox3, ComboBox1, ListBox1, Button1}
         Dim tracks() As Control = {GroupBox1, GroupBox2, w0, w1, w2, d0, d1, d2, d3, sall, Button8}
         Dim pictures() As Control = {PictureBox1, PictureBox2, PictureBox3, PictureBox4, PictureBox5, PictureBox6, Label11}

@@ -373,7 +373,7 @@ Partial Public Class Form1
                 ' The MouseDown handler is called directly, with PictureBox5 as sender and this
                 ' click's EventArgs, so the next step starts without a mouse press on the picture
                 ' box.
-                PictureBox5_MouseDown(PictureBox5, e)
+                PictureButtons_MouseDown(PictureBox5, e)
             End If
 
         End If
