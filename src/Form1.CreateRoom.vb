@@ -100,8 +100,7 @@ Partial Public Class Form1
 
         ' Every check runs and appends its message, so one box lists all the problems together.
         If ERROR_M <> "" Then
-            Dim BTN1 As Object
-            BTN1 = MsgBox("错误提示:" & ERROR_M, MsgBoxStyle.OkOnly, "错误提示")
+            MsgBox("错误提示:" & ERROR_M, MsgBoxStyle.OkOnly, "错误提示")
         Else
             inputuid.Enabled = False
 
@@ -375,8 +374,7 @@ Partial Public Class Form1
                 ' program launched.
                 roomer = uid
             Else
-                Dim BTN1 As Object
-                BTN1 = MsgBox("错误提示:" & ERROR_M, MsgBoxStyle.OkOnly, "错误提示")
+                MsgBox("错误提示:" & ERROR_M, MsgBoxStyle.OkOnly, "错误提示")
             End If
         End If
     End Sub

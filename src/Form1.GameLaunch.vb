@@ -81,14 +81,13 @@ Partial Public Class Form1
             If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
 
 
-            Dim serverhtml2 As Object
             Dim sendstr2 As String
             sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
             ' Now is appended as abc, so the URL differs on every call.
             serverhtml = GetBody(softweb & "/rbr/alllow.asp?menu=allexitrbr&roomid=" & roomid & sendstr2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
             If InStr(serverhtml, "||") > 0 Then
                 alllow = serverhtml
-                serverhtml2 = MsgBox("全部人[强制退出游戏]命令已发出，所有人在20秒内会陆续收到系统命令并执行...", MsgBoxStyle.OkOnly, "成功提示 ...")
+                MsgBox("全部人[强制退出游戏]命令已发出，所有人在20秒内会陆续收到系统命令并执行...", MsgBoxStyle.OkOnly, "成功提示 ...")
             End If
         End If
         Dim p As Process
@@ -112,9 +111,8 @@ Partial Public Class Form1
 
     Private Sub RichardBurnsRallyToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles RichardBurnsRallyToolStripMenuItem.Click
         Dim wshShell As Object
-        Dim appisrun As Object
         If GPATH = "" Then
-            appisrun = MsgBox("请设置RBR游戏路径，在稍后出现的对话框里找到【RBR游戏主文件夹】点打开即可保存游戏路径...", MsgBoxStyle.OkOnly, "路径错误 ...")
+            MsgBox("请设置RBR游戏路径，在稍后出现的对话框里找到【RBR游戏主文件夹】点打开即可保存游戏路径...", MsgBoxStyle.OkOnly, "路径错误 ...")
             ' The method exits after the path dialog, so the folder is not opened on this click.
             FindgamewhereToolStripMenuItem_Click(FindgamewhereToolStripMenuItem, New System.EventArgs())
             Exit Sub
@@ -222,7 +220,6 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
 
 
-        Dim serverhtml2 As Object
         Dim sendstr2 As String
         sendstr2 = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
         ' Any response containing "||" counts as success. Otherwise nothing below is reset or
@@ -309,7 +306,7 @@ Partial Public Class Form1
                 End If
             End If
         Else
-            serverhtml2 = MsgBox("错误提示:由于网络问题，主动退房申请没有发送到服务器，退房失败..." & vbCrLf & serverhtml, MsgBoxStyle.OkOnly, "错误提示")
+            MsgBox("错误提示:由于网络问题，主动退房申请没有发送到服务器，退房失败..." & vbCrLf & serverhtml, MsgBoxStyle.OkOnly, "错误提示")
         End If
 
 

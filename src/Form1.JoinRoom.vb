@@ -7,7 +7,6 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timergoroom_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timergoroom.Tick
         Dim mypro As System.Diagnostics.Process
-        Dim msgboxret
         Dim adminstr As String
         If Timer8.Enabled = True Then
             Timer8.Enabled = False
@@ -54,7 +53,7 @@ Partial Public Class Form1
         ' Without "roomip:" in the reply the join ends here with the server text shown, and the
         ' room list, if it is showing, refreshes again.
         If InStr(serverhtml, "roomip:") = 0 Then
-            msgboxret = MsgBox("错误提示:SORRY，IP错误，该房间已关闭" & vbCrLf & serverhtml, , "错误提示")
+            MsgBox("错误提示:SORRY，IP错误，该房间已关闭" & vbCrLf & serverhtml, , "错误提示")
             j13.Enabled = True
             ProgressBar1.Visible = False
             If pagego.Visible = True Then Timer8.Enabled = True
@@ -87,7 +86,7 @@ Partial Public Class Form1
             Else
                 ee = "网络问题，连接服务器失败!"
             End If
-            msgboxret = MsgBox("服务器提示:" & ee, , "服务器提示")
+            MsgBox("服务器提示:" & ee, , "服务器提示")
             j13.Enabled = True
             Timergoroom.Enabled = True
             ProgressBar1.Visible = False

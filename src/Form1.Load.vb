@@ -9,9 +9,8 @@ Partial Public Class Form1
         softweb = "http://www.zalvirio.example/"
         adminlogin.Enabled = False
         Dim workingArea As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
-        Dim iShortResult As Short
         If VB6.PixelsToTwipsX(workingArea.Width) < 15000 Then
-            iShortResult = MsgBox("系统提示：程序要求系统显示分辨率至少达到1024 X 768，否则无法启动 ...", MsgBoxStyle.OkOnly, "系统错误 ...")
+            MsgBox("系统提示：程序要求系统显示分辨率至少达到1024 X 768，否则无法启动 ...", MsgBoxStyle.OkOnly, "系统错误 ...")
             End
         End If
         slistmus = 0

@@ -793,7 +793,6 @@ Partial Public Class Form1
     ''' opened last.
     ''' </summary>
     Private Sub Button7_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles Button7.Click
-        Dim i, j, k
         If Button7.Text = "提交 NickName" Then
             ' Accepts 1 to 16 characters. Len counts characters, not bytes, so 16 Chinese
             ' characters still pass.
@@ -814,14 +813,14 @@ Partial Public Class Form1
                     Me.Text = metext
                 End If
 
-                i = MsgBox("提示：您在游戏里用的英文名设置成功...", MsgBoxStyle.OkOnly, "提示 ...")
+                MsgBox("提示：您在游戏里用的英文名设置成功...", MsgBoxStyle.OkOnly, "提示 ...")
                 ' Changing the nickname clears the host flag before homepage_Click runs.
                 iamroomer = False
 
                 Call homepage_Click(homepage, New System.EventArgs)
 
             Else
-                j = MsgBox("提示：英文名不能为空值，长度也不能超过16...", MsgBoxStyle.OkOnly, "提示 ...")
+                MsgBox("提示：英文名不能为空值，长度也不能超过16...", MsgBoxStyle.OkOnly, "提示 ...")
                 Button7.Visible = False
                 Label17.Visible = False
 
@@ -832,7 +831,7 @@ Partial Public Class Form1
         ElseIf InStr(Button7.Text, "提交 Pass") > 0 Then
             ' A wrong password leaves the prompt open for another try.
             If nowroompass <> TextBox5.Text Then
-                k = MsgBox("提示：密码错误...", MsgBoxStyle.OkOnly, "提示 ...")
+                MsgBox("提示：密码错误...", MsgBoxStyle.OkOnly, "提示 ...")
             Else
                 ' Re-runs the row handler that opened the prompt. TextBox5 now matches, so that
                 ' handler takes its join branch instead of reopening the prompt, provided that

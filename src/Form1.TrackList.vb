@@ -285,7 +285,7 @@ Partial Public Class Form1
         ' connects. Nothing is hidden on this path, so the operator can change the selection and
         ' click again.
         If Count = 0 Then
-            Dim a As Object = MsgBox("错误提示:至少要选几条赛道吧，只要有一个人连接，服务器将循环跑这些赛道", MsgBoxStyle.OkOnly, "错误提示")
+            MsgBox("错误提示:至少要选几条赛道吧，只要有一个人连接，服务器将循环跑这些赛道", MsgBoxStyle.OkOnly, "错误提示")
         Else
             ' Controls are hidden only once at least one track is listed. This removes every
             ' weather, damage and track control, the two group boxes, sall and the s100 to s700
