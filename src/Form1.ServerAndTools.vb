@@ -86,7 +86,6 @@ Partial Public Class Form1
             End If
             keyssent = True
         End If
-        ' The value must lie between the bar's Minimum and Maximum, or the assignment throws.
         ProgressBar1.Value = 97
         If keyssent = True Then
             ' The second round of keys is sent only when the first round was. Otherwise the focus
@@ -96,7 +95,6 @@ Partial Public Class Form1
                 SendKeys.SendWait("{tab}" & " ")
             End If
         End If
-        ' Close releases this Process handle. The client keeps running.
         rbrnet22.Close()
 
         ' Disabled so the settings file is not rewritten and the client not started a second time

@@ -366,9 +366,6 @@ Partial Public Class Form1
             ' Hiding the button itself stops the list from being rebuilt, so Maps and Count keep
             ' the values from this click.
             Button8.Visible = False
-            ' InStr returns 0 when the text is absent and also when nickname is Nothing or empty.
-            ' The next step therefore runs for every nickname that does not contain this text.
-            ' Under the default Option Compare Binary the match is case-sensitive.
             If InStr(nickname, "user4821") = 0 Then
                 ' The MouseDown handler is called directly, with PictureBox5 as sender and this
                 ' click's EventArgs, so the next step starts without a mouse press on the picture

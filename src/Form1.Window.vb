@@ -111,7 +111,6 @@ Partial Public Class Form1
         ' saved here.
         Myline = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "dedpass:" & dedpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & _
         "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & "" & vbCrLf & "CTRANS:" & CTRANS & "" & vbCrLf & "mypcip:" & mypcip
-        ' OpenMode.Output truncates the existing file.
         FileOpen(mfile, mystr, OpenMode.Output)
         PrintLine(mfile, Myline)
         FileClose(mfile)
