@@ -117,7 +117,7 @@ Partial Public Class Form1
             FindgamewhereToolStripMenuItem_Click(FindgamewhereToolStripMenuItem, New System.EventArgs())
             Exit Sub
         End If
-        wshShell = CreateObject("wscript.shell")
+        wshShell = CreateObject("WScript.Shell")
         ' The exe name is removed from the lower-cased path, so Internet Explorer opens the game
         ' folder.
         wshShell.Run("iexplore.exe " & Replace(LCase(GPATH), "richardburnsrally.exe", ""))

@@ -866,7 +866,7 @@ Partial Public Class Form1
         If vol > 0 Then
         End If
 
-        myie2 = CreateObject("wscript.shell")
+        myie2 = CreateObject("WScript.Shell")
         myie2.run("iexplore.exe http://www.zalvirio.com/first02.asp?content=就插件程序ID为49的说两句，程序名称为：RBR游戏大厅v1.61………………我说：&m=#3")
 
         ' Releases this handler's reference to the COM object.

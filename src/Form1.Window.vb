@@ -64,12 +64,12 @@ Partial Public Class Form1
 
     End Sub
     Private Sub Image2_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Image2.Click
-        Dim w As Object = Microsoft.VisualBasic.CreateObject("wscript.shell")
+        Dim w As Object = Microsoft.VisualBasic.CreateObject("WScript.Shell")
         w.run("iexplore.exe http://www.lobbyforum.example/forum.php?mod=forumdisplay&fid=72")
         w = Nothing
     End Sub
     Public Sub readme_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles readme.Click
-        Dim w As Object = Microsoft.VisualBasic.CreateObject("wscript.shell")
+        Dim w As Object = Microsoft.VisualBasic.CreateObject("WScript.Shell")
         w.run("iexplore.exe " & Me.softweb & "/rbr/readme.asp")
         w = Nothing
     End Sub
