@@ -110,7 +110,7 @@ Partial Public Class Form1
         ' config.txt is rewritten in full as key:value lines. The CCAR and CTRANS read above are
         ' saved here.
         Myline = "softweb:" & softweb & vbCrLf & "uid:" & uid & vbCrLf & "rbrpass:" & rbrpass & vbCrLf & "dedpass:" & dedpass & vbCrLf & "nickname:" & nickname & vbCrLf & "pcport:" & pcport & vbCrLf & "roomname:" & roomname & vbCrLf & _
-        "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & "" & vbCrLf & "CTRANS:" & CTRANS & "" & vbCrLf & "mypcip:" & mypcip
+        "rbrver:" & rbrver & vbCrLf & "myip:" & myip & vbCrLf & "vol:" & vol & vbCrLf & "GPATH:" & GPATH & vbCrLf & "CCAR:" & CCAR & vbCrLf & "CTRANS:" & CTRANS & vbCrLf & "mypcip:" & mypcip
         FileOpen(mfile, mystr, OpenMode.Output)
         PrintLine(mfile, Myline)
         FileClose(mfile)
