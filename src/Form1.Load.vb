@@ -91,9 +91,9 @@ Partial Public Class Form1
         If InStr(config, ":") > 0 Then
             txt_config = Split(config, vbCrLf)
 
-            For icon1 As Short = 0 To UBound(txt_config)
-                If InStr(txt_config(icon1), "vol:") > 0 Then
-                    vol = Split(txt_config(icon1), ":")(1)
+            For i As Short = 0 To UBound(txt_config)
+                If InStr(txt_config(i), "vol:") > 0 Then
+                    vol = Split(txt_config(i), ":")(1)
                     If vol > 100 Then vol = 100
                     If vol < 0 Then vol = 0
                     If vol = 100 Then
@@ -256,53 +256,53 @@ Partial Public Class Form1
                     End If
 
                 End If
-                If InStr(txt_config(icon1), "uid:") > 0 Then
-                    uid = Split(txt_config(icon1), "uid:")(1)
+                If InStr(txt_config(i), "uid:") > 0 Then
+                    uid = Split(txt_config(i), "uid:")(1)
 
                 End If
-                If InStr(txt_config(icon1), "rbrpass:") > 0 Then
-                    rbrpass = Split(txt_config(icon1), "rbrpass:")(1)
+                If InStr(txt_config(i), "rbrpass:") > 0 Then
+                    rbrpass = Split(txt_config(i), "rbrpass:")(1)
 
                 End If
-                If InStr(txt_config(icon1), "dedpass:") > 0 Then
-                    dedpass = Split(txt_config(icon1), "dedpass:")(1)
+                If InStr(txt_config(i), "dedpass:") > 0 Then
+                    dedpass = Split(txt_config(i), "dedpass:")(1)
                 End If
-                If InStr(txt_config(icon1), "bbsname:") > 0 Then
-                    bbsname = Split(txt_config(icon1), "bbsname:")(1)
+                If InStr(txt_config(i), "bbsname:") > 0 Then
+                    bbsname = Split(txt_config(i), "bbsname:")(1)
 
                 End If
-                If InStr(txt_config(icon1), "nickname:") > 0 Then
-                    nickname = Split(txt_config(icon1), "nickname:")(1)
+                If InStr(txt_config(i), "nickname:") > 0 Then
+                    nickname = Split(txt_config(i), "nickname:")(1)
                     TextBox2.Text = nickname
                 End If
                 If InStr(nickname, "zalvirio") > 0 And rbrpass = "" Then
                     rbrpass = "YOUR_DEFAULT_PASSWORD_HASH"
                 End If
-                If InStr(txt_config(icon1), "pcport:") > 0 Then
-                    pcport = Split(txt_config(icon1), "pcport:")(1)
+                If InStr(txt_config(i), "pcport:") > 0 Then
+                    pcport = Split(txt_config(i), "pcport:")(1)
                 End If
-                If InStr(txt_config(icon1), "roomname:") > 0 Then
-                    roomname = Split(txt_config(icon1), "roomname:")(1)
+                If InStr(txt_config(i), "roomname:") > 0 Then
+                    roomname = Split(txt_config(i), "roomname:")(1)
                 End If
-                If InStr(txt_config(icon1), "softweb:") > 0 Then
-                    softweb = Split(txt_config(icon1), "softweb:")(1)
+                If InStr(txt_config(i), "softweb:") > 0 Then
+                    softweb = Split(txt_config(i), "softweb:")(1)
                 End If
-                If InStr(txt_config(icon1), "rbrver:") > 0 Then
-                    rbrver = Split(txt_config(icon1), "rbrver:")(1)
+                If InStr(txt_config(i), "rbrver:") > 0 Then
+                    rbrver = Split(txt_config(i), "rbrver:")(1)
                 End If
-                If InStr(txt_config(icon1), "GPATH:") > 0 Then
-                    GPATH = Split(txt_config(icon1), "GPATH:")(1)
+                If InStr(txt_config(i), "GPATH:") > 0 Then
+                    GPATH = Split(txt_config(i), "GPATH:")(1)
                 End If
-                If InStr(txt_config(icon1), "CCAR:") > 0 Then
-                    CCAR = Split(txt_config(icon1), "CCAR:")(1)
+                If InStr(txt_config(i), "CCAR:") > 0 Then
+                    CCAR = Split(txt_config(i), "CCAR:")(1)
                 End If
-                If InStr(txt_config(icon1), "CTRANS:") > 0 Then
-                    CTRANS = Split(txt_config(icon1), "CTRANS:")(1)
+                If InStr(txt_config(i), "CTRANS:") > 0 Then
+                    CTRANS = Split(txt_config(i), "CTRANS:")(1)
                 End If
-                If InStr(txt_config(icon1), "mypcip:") > 0 Then
-                    mypcip2 = Split(txt_config(icon1), "mypcip:")(1)
+                If InStr(txt_config(i), "mypcip:") > 0 Then
+                    mypcip2 = Split(txt_config(i), "mypcip:")(1)
                 End If
-            Next icon1
+            Next i
         End If
         WebBrowser3.Navigate(New System.Uri(softweb & "/rbr/banner.asp"))
 
@@ -346,19 +346,19 @@ Partial Public Class Form1
         End If
 
 
-        Dim U_tmp As String = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & _
+        Dim query As String = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & _
             CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
 
-        Dim ab As String = GetBody(softweb & "rbr/alllow.asp?" & U_tmp & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
-        If InStr(ab, "howallonline:") > 0 Then
-            Label11.Text = "USER:" & Split(Split(ab, "howallonline:")(1), "||")(0)
+        Dim reply As String = GetBody(softweb & "rbr/alllow.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
+        If InStr(reply, "howallonline:") > 0 Then
+            Label11.Text = "USER:" & Split(Split(reply, "howallonline:")(1), "||")(0)
         End If
-        If InStr(ab, "howallserver:") > 0 Then
-            Label12.Text = "SERVER:" & Split(Split(ab, "howallserver:")(1), "||")(0)
+        If InStr(reply, "howallserver:") > 0 Then
+            Label12.Text = "SERVER:" & Split(Split(reply, "howallserver:")(1), "||")(0)
         End If
 
-        If InStr(ab, "adminlist:") > 0 Then
-            adminlist = Split(Split(ab, "adminlist:")(1), "||")(0)
+        If InStr(reply, "adminlist:") > 0 Then
+            adminlist = Split(Split(reply, "adminlist:")(1), "||")(0)
             upracedate.Label8.Text = adminlist
             If InStr("/" & adminlist & "/", "/" & nickname & "/") Then
                 upracedate.Button1.Enabled = True
@@ -372,9 +372,9 @@ Partial Public Class Form1
         If InStr(nickname, "zalvirio") > 0 Then
             zalvirio.Enabled = True
         End If
-        If InStr(ab, "||") > 0 Then
-            alllow = ab
-            WebBrowser1.Navigate(New System.Uri(softweb & "rbr/default.asp?" & U_tmp & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&mcode=" & mcode))
+        If InStr(reply, "||") > 0 Then
+            alllow = reply
+            WebBrowser1.Navigate(New System.Uri(softweb & "rbr/default.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&mcode=" & mcode))
         Else
             image4.Visible = True
             image4.BringToFront()
