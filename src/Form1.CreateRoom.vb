@@ -31,7 +31,7 @@ Partial Public Class Form1
         End If
         If Count = 0 Then
             ' Any text containing "3." or "2.2" passes, for example "RBRnet 2.2 Server".
-            If InStr(ComboBox1.Text, "3.", ) = 0 And InStr(ComboBox1.Text, "2.2") = 0 Then
+            If InStr(ComboBox1.Text, "3.") = 0 And InStr(ComboBox1.Text, "2.2") = 0 Then
                 ERROR_M += "RBRnet版本错误，目前只支持2.2和3.x版本；"
             End If
         End If
@@ -131,12 +131,6 @@ Partial Public Class Form1
             roomintro = Replace(roomintro, " ", "[]")
 
             ProgressBar1.Value = 40
-            If CheckBox2.Checked = True Then
-            End If
-
-            If CheckBox3.Checked = True Then
-            End If
-
             ProgressBar1.Value = 50
             ' Only the text before the first comma is kept. Example: "Room,1" becomes "Room".
             If InStr(mypcname, ",") > 0 Then
@@ -259,11 +253,11 @@ Partial Public Class Form1
                 Button2.Visible = True
                 Button3.Visible = False
 
-                Button4.Visible = (True)
+                Button4.Visible = True
                 Button6.Visible = False
                 Button5.Visible = False
 
-                Button4.Enabled = (True)
+                Button4.Enabled = True
 
                 WebBrowser2.Navigate(New Uri(softweb & "rbr/room.asp?roomid=" & roomid & BODYDATA & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
                 ProgressBar1.Value = 90
@@ -297,7 +291,7 @@ Partial Public Class Form1
 
                 Dim rbrserver As System.Diagnostics.Process
 
-                FP = (FreeFile())
+                FP = FreeFile()
                 ' The 3.x file is the same for host and dedicated server. Only 2.2 builds a
                 ' different file for each role.
                 If InStr(rbrver, "3.") > 0 Then
