@@ -47,8 +47,8 @@ Partial Public Class Form1
         ' This waits up to 2 seconds for the add-on window before keys are sent, and returns
         ' sooner if the process exits.
         p.WaitForExit(2000)
-        Dim recallbk As Object
-        recallbk = False
+        Dim keyssent As Object
+        keyssent = False
         If Not p.HasExited AndAlso p.Responding Then
             If TextBox5.Text <> "" And CheckBox1.Checked Then
                 ' SendKeys types into whatever window has focus. Space, then Shift+Tab back to the
@@ -57,11 +57,11 @@ Partial Public Class Form1
             Else
                 SendKeys.SendWait(" {enter}")
             End If
-            recallbk = True
+            keyssent = True
         End If
         ' Timer6 raises this to 100 once it sees an rbrnet process.
         ProgressBar1.Value = 97
-        If recallbk = True And iamser = False Then
+        If keyssent = True And iamser = False Then
             p.WaitForExit(6000) '等6秒，手动密码
             If Not p.HasExited AndAlso p.Responding Then
                 ' Five tabs and a space are sent only on the joining side, after the 6 second
@@ -148,8 +148,8 @@ Partial Public Class Form1
         Timer6.Enabled = False
         rbrisrun = False
         rbrnetisrun = False
-        Dim border As Object
-        border = False
+        Dim rbrnet22isrun As Object
+        rbrnet22isrun = False
         Dim p As Process
         Dim i As Integer
         Dim varr() As Process
@@ -167,7 +167,7 @@ Partial Public Class Form1
                 If ProgressBar1.Value < 100 Then ProgressBar1.Value = 100
             End If
             If InStr(LCase(p.ProcessName), "rbrnet22") > 0 Then
-                border = True
+                rbrnet22isrun = True
             End If
         Next i
         ' A game running without any add-on is killed. Only the first matching process is killed.
@@ -204,7 +204,7 @@ Partial Public Class Form1
         End If
         ' This runs last, so Button6 ends up enabled exactly when no RBRnet22 process was seen,
         ' whatever was set above.
-        If border = True Then
+        If rbrnet22isrun = True Then
             Button6.Enabled = False
         Else
             Button6.Enabled = True
