@@ -7,7 +7,7 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub Timergoroom_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timergoroom.Tick
         Dim mypro As System.Diagnostics.Process
-        Dim adminstr As String
+        Dim query As String
         If Timer8.Enabled = True Then
             Timer8.Enabled = False
         End If
@@ -46,10 +46,10 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then
             nickname = Split(nickname, ",")(0)
         End If
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        query = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
         ' Appending Now makes the request URL differ on every call.
-        serverhtml = GetBody(softweb & "/rbr/room.asp?menu=sys&syspass=YOUR_SYSPASS&roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now, "GB2312")
+        serverhtml = GetBody(softweb & "/rbr/room.asp?menu=sys&syspass=YOUR_SYSPASS&roomid=" + roomid + query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now, "GB2312")
         ' Without "roomip:" in the reply the join ends here with the server text shown, and the
         ' room list, if it is showing, refreshes again.
         If InStr(serverhtml, "roomip:") = 0 Then
@@ -80,13 +80,13 @@ Partial Public Class Form1
         ' The server signals success with an empty "error:||". Any other reply aborts and enables
         ' Timergoroom again, so the join is retried on the next tick.
         If InStr(serverhtml, "error:||") = 0 Then
-            Dim ee As String = ""
+            Dim servermsg As String = ""
             If InStr(serverhtml, "error:") > 0 Then
-                ee = Split(Split(serverhtml, "error:")(1), "||")(0)
+                servermsg = Split(Split(serverhtml, "error:")(1), "||")(0)
             Else
-                ee = "网络问题，连接服务器失败!"
+                servermsg = "网络问题，连接服务器失败!"
             End If
-            MsgBox("服务器提示:" & ee, , "服务器提示")
+            MsgBox("服务器提示:" & servermsg, , "服务器提示")
             j13.Enabled = True
             Timergoroom.Enabled = True
             ProgressBar1.Visible = False
@@ -229,9 +229,9 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then
             nickname = Split(nickname, ",")(0)
         End If
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        query = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
         ' Timer7 reloads this room page from now on until roomid is 0.
-        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
+        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?roomid=" + roomid + query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
         Timer7.Enabled = True
 
 
@@ -299,8 +299,6 @@ Partial Public Class Form1
         '等待程序启动完毕
 
         mypro.WaitForExit(2000)
-        Dim rbrrunok
-        rbrrunok = False
 
         ' The keys go to whichever window has focus. "+{tab}" is Shift+Tab. The password is typed
         ' as it is: SendKeysText braces the characters SendKeys would read as codes.
@@ -310,7 +308,6 @@ Partial Public Class Form1
             Else
                 SendKeys.SendWait("{tab} {enter}")
             End If
-            rbrrunok = True
         End If
         ProgressBar1.Value = 97
 
@@ -384,7 +381,7 @@ Partial Public Class Form1
         End If
         WebBrowser1.Visible = True
         WebBrowser1.BringToFront()
-        Dim adminstr As String
+        Dim query As String
 
 
         If InStr(mypcname, ",") > 0 Then
@@ -398,9 +395,9 @@ Partial Public Class Form1
         End If
 
         ' This string has no leading "&" because it follows "menu=1&" in the URL.
-        adminstr = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
 
-        WebBrowser1.Navigate(New System.Uri(softweb & "rbr/online.asp?menu=1&" + adminstr + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
+        WebBrowser1.Navigate(New System.Uri(softweb & "rbr/online.asp?menu=1&" + query + "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     ''' <summary>
@@ -423,10 +420,10 @@ Partial Public Class Form1
         If InStr(nickname, ",") > 0 Then
             nickname = Split(nickname, ",")(0)
         End If
-        Dim adminstr As String
+        Dim query As String
         ' Unlike the join request, this reload sends no run flags or mcode.
-        adminstr = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname)
-        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?comefrom=lobby&roomid=" + roomid + adminstr & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
+        query = "&room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname)
+        WebBrowser2.Navigate(New System.Uri(softweb & "rbr/room.asp?comefrom=lobby&roomid=" + roomid + query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" + Now))
         WebBrowser2.Refresh()
 
     End Sub

@@ -863,13 +863,9 @@ Partial Public Class Form1
     ''' </summary>
     Private Sub LiuyanToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles LiuyanToolStripMenuItem.Click
         Dim myie2
-        If vol > 0 Then
-        End If
-
         myie2 = CreateObject("WScript.Shell")
         myie2.run("iexplore.exe http://www.zalvirio.com/first02.asp?content=就插件程序ID为49的说两句，程序名称为：RBR游戏大厅v1.61………………我说：&m=#3")
 
-        ' Releases this handler's reference to the COM object.
         myie2 = Nothing
     End Sub
 
