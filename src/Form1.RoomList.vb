@@ -1,7 +1,3 @@
-Imports System.Net.Dns
-Imports System.Drawing.Text
-Imports System.Net.Sockets
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 

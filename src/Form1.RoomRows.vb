@@ -1,7 +1,3 @@
-Imports Microsoft.Win32
-Imports vb = Microsoft.VisualBasic
-Imports System.Drawing.Drawing2D
-
 Partial Public Class Form1
     Inherits System.Windows.Forms.Form
 
@@ -705,7 +701,7 @@ Partial Public Class Form1
     ''' values.
     ''' </summary>
     Private Sub HowtosetlanToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles HowtosetlanToolStripMenuItem.Click
-        Dim temp2 As String
+        Dim query As String
         WebBrowser1.Visible = True
         WebBrowser1.BringToFront()
         ' Each value is cut at its first comma, and the shorter value is written back to the
@@ -715,8 +711,8 @@ Partial Public Class Form1
         If InStr(roomname, ",") > 0 Then roomname = Split(roomname, ",")(0)
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
         ' Unlike the list request in Timer8_Tick, this query also sends mcode.
-        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
-        WebBrowser1.Navigate(New Uri(softweb & "rbr/setlan.asp?" & temp2 & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
+        query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun & "&mcode=" & mcode
+        WebBrowser1.Navigate(New Uri(softweb & "rbr/setlan.asp?" & query & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname)))
     End Sub
 
     ''' <summary>
@@ -726,16 +722,16 @@ Partial Public Class Form1
         ' After the first tick the timer runs no more often than every 20000 ms (20 s). Larger
         ' intervals are left as they are.
         If Timer8.Interval < 20000 Then Timer8.Interval = 20000
-        Dim temp2 As String
+        Dim query As String
         ProgressBar1.Visible = True
         ProgressBar1.Value = 20
         If InStr(mypcname, ",") > 0 Then mypcname = Split(mypcname, ",")(0)
         If InStr(roomname, ",") > 0 Then roomname = Split(roomname, ",")(0)
         If InStr(nickname, ",") > 0 Then nickname = Split(nickname, ",")(0)
-        temp2 = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
+        query = "room=" & roomnumber & "&roomer=" & roomer & "&roomname=" & Net.WebUtility.UrlEncode(roomname) & "&CCAR=" & CCAR & "&CTRANS=" & CTRANS & "&nickname=" & Net.WebUtility.UrlEncode(nickname) & "&rbrisrun=" & rbrisrun & "&rbrnetisrun=" & rbrnetisrun
         ' Now is appended so each request URL differs from the previous one. The page number is
         ' read from listpage's text.
-        serverlist = GetBody(softweb & "rbr/gamelist.asp?" & temp2 & "&page=" & listpage.Text & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
+        serverlist = GetBody(softweb & "rbr/gamelist.asp?" & query & "&page=" & listpage.Text & "&mypcname=" & Net.WebUtility.UrlEncode(mypcname) & "&abc=" & Now, "GB2312")
         ProgressBar1.Value = 60
         ' Timerlist is enabled only after serverlist holds the new response.
         Timerlist.Enabled = True
