@@ -10,17 +10,17 @@ Partial Public Class Form1
 
     Private Sub Button6_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button6.Click
         ' The settings file sits next to this program's executable.
-        Dim s As String = My.Application.Info.DirectoryPath & "\RBRnet.ini"
-        Dim ss As String
-        Dim StreamWrite As Integer
-        StreamWrite = FreeFile()
+        Dim inipath As String = My.Application.Info.DirectoryPath & "\RBRnet.ini"
+        Dim initext As String
+        Dim inifile As Integer
+        inifile = FreeFile()
 
 
         ' Only a version containing "2.2" has settings here; any other writes and starts nothing.
         If InStr(rbrver, "2.2") > 0 Then
 
 
-            ss = "[MAIN]" _
+            initext = "[MAIN]" _
                  + vbCrLf + "PNUM=12" _
                  + vbCrLf + "GNAME=RBRnet 2.2 Server" _
                  + vbCrLf + "NAME=" + nickname _
@@ -65,9 +65,9 @@ Partial Public Class Form1
 
 
         Dim rbrnet22 As Process
-        FileOpen(StreamWrite, s, OpenMode.Output)
-        PrintLine(StreamWrite, ss)
-        FileClose(StreamWrite)
+        FileOpen(inifile, inipath, OpenMode.Output)
+        PrintLine(inifile, initext)
+        FileClose(inifile)
         rbrnet22 = Process.Start(My.Application.Info.DirectoryPath & "\RBRnet22.exe")
         ' WaitForExit is used here as a delay: it returns after at most 2 s while the client keeps
         ' running, which gives its window time to appear before the keys are sent.
@@ -176,17 +176,17 @@ Partial Public Class Form1
             ' index. If Count is 6, this adds MAP6 to MAP11 and leaves Count at 12.
             If InStr(mypcname, "3000") > 0 Then
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 0" & vbCrLf & "StageID = 41" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 1" & vbCrLf & "StageID = 42" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 2" & vbCrLf & "StageID = 43" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 3" & vbCrLf & "StageID = 44" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 4" & vbCrLf & "StageID = 45" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
                 Me.Maps = Me.Maps & vbCrLf & "[MAP" & Count & "]" & vbCrLf & "Country = 3" & vbCrLf & "Damage = " & damage & vbCrLf & "Stage = 5" & vbCrLf & "StageID = 46" & vbCrLf & "Weather = 2"
-                Count = (Count + 1)
+                Count = Count + 1
             End If
 
             ' This is set before Button1_Click is called, so any read of TextBox1 inside that
@@ -213,7 +213,7 @@ Partial Public Class Form1
         ' The counter grows by the timer Interval on each tick, and each band below is 30000 wide.
         ' Interval must stay at or below 30000, or a band can be skipped. For example, at 40000
         ' the counts are 40000, 80000 and 120000, so the reset band is never reached.
-        mm0759count = (mm0759count + mm0759all.Interval)
+        mm0759count = mm0759count + mm0759all.Interval
         WebBrowser1.Visible = False
         Timer8.Enabled = False
         ProgressBar1.Visible = False
