@@ -11,37 +11,21 @@ Partial Public Class Form1
 		' When no texts are loaded yet, every button in the array does nothing, including the web
 		' pages.
 		If alllow <> "" Then
-			Dim alllist() As String
-			Dim txt As String
 			If Index = 0 Then
 				Command2(0).Enabled = False
-				alllist = Split(alllow, "||")
-				txt = alllist(0)
-				ShowText1.ShowTextWord(txt, "比赛规则")
+				ShowText1.ShowTextWord(Split(alllow, "||")(0), "比赛规则")
 				Command2(0).Enabled = True
 			ElseIf Index = 1 Then
-				Dim alllist1() As String
-				Dim txt1 As String
-				alllist1 = Split(alllow, "||")
-				txt1 = alllist1(1)
 				Command2(0).Enabled = False
-				ShowText1.ShowTextWord(txt1, "比赛时间")
+				ShowText1.ShowTextWord(Split(alllow, "||")(1), "比赛时间")
 				Command2(0).Enabled = True
 			ElseIf Index = 2 Then
 				Command2(0).Enabled = False
-				Dim alllist3() As String
-				Dim txt3 As String
-				alllist3 = Split(alllow, "||")
-				txt3 = alllist3(2)
-				ShowText1.ShowTextWord(txt3, "奖品设置")
+				ShowText1.ShowTextWord(Split(alllow, "||")(2), "奖品设置")
 				Command2(0).Enabled = True
 			ElseIf Index = 3 Then
-				Dim txt3 As String
-				Dim alllist2() As String
-				alllist2 = Split(alllow, "||")
-				txt3 = alllist2(3)
 				Command2(0).Enabled = False
-				ShowText1.ShowTextWord(txt3, "参赛须知")
+				ShowText1.ShowTextWord(Split(alllow, "||")(3), "参赛须知")
 				Command2(0).Enabled = True
 			ElseIf Index = 4 Then
 				WebBrowser1.Visible = True
@@ -115,9 +99,7 @@ Partial Public Class Form1
 	End Sub
 
 	Public Sub prizes_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs)
-		Dim alllist3 As String() = Split(alllow, "||")
-		Dim txt3 As String = alllist3(2)
-		ShowText1.ShowTextWord(txt3, "奖品设置")
+		ShowText1.ShowTextWord(Split(alllow, "||")(2), "奖品设置")
 	End Sub
 
 	''' <summary>
