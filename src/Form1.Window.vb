@@ -11,13 +11,10 @@ Partial Public Class Form1
     ''' still go through.
     ''' </summary>
     Private Sub Form1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
-        Dim CloseReason As System.Windows.Forms.CloseReason = eventArgs.CloseReason
-        If CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
-            Cancel = True
+        If eventArgs.CloseReason = System.Windows.Forms.CloseReason.UserClosing Then
+            eventArgs.Cancel = True
             Me.WindowState = System.Windows.Forms.FormWindowState.Minimized
         End If
-        eventArgs.Cancel = Cancel
     End Sub
     Private Sub Form1_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Resize
         ' Skip layout while minimized, where the form's size is not a usable basis for the child

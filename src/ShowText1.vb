@@ -63,10 +63,7 @@ Friend Class ShowText1
     End Sub
 
     Private Sub ShowText1_FormClosing(ByVal eventSender As System.Object, ByVal eventArgs As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
-        Dim Cancel As Boolean = eventArgs.Cancel
         Me.Hide()
-
-        eventArgs.Cancel = Cancel
     End Sub
     Private Sub ShowText1_Resize(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles Me.Resize
 
