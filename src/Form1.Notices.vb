@@ -110,9 +110,7 @@ Partial Public Class Form1
 			Timer8.Enabled = False
 		End If
 
-		Dim alllist0 As String() = Split(alllow, "||")
-		Dim txt0 As String = alllist0(0)
-		ShowText1.ShowTextWord(txt0, "比赛规则")
+		ShowText1.ShowTextWord(Split(alllow, "||")(0), "比赛规则")
 	End Sub
 
 	Public Sub fordesign_Click(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles fordesign.Click
